@@ -1,0 +1,4 @@
+Partial Class Haubtansicht
+    Inherits System.Windows.Forms.Form
+
+End Class
