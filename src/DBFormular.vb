@@ -230,11 +230,11 @@ Public Class DBFormular
 
             ' The first eight characters of db_Kennung are taken as year, month, day. "20160723"
             ' shows as "23.07.2016" here and as "2016-07-23" in the other branch.
-            TextBox16.Text = Mid(db_Kennung, 7, 2) & "." & Mid(db_Kennung, 5, 2) & "." & Left(db_Kennung, 4)
+            TextBox16.Text = Mid(db_Kennung, 7, 2) & "." & Mid(db_Kennung, 5, 2) & "." & Microsoft.VisualBasic.Left(db_Kennung, 4)
 
         Else
 
-            TextBox16.Text = Left(db_Kennung, 4) & "-" & Mid(db_Kennung, 5, 2) & "-" & Mid(db_Kennung, 7, 2)
+            TextBox16.Text = Microsoft.VisualBasic.Left(db_Kennung, 4) & "-" & Mid(db_Kennung, 5, 2) & "-" & Mid(db_Kennung, 7, 2)
 
         End If
 

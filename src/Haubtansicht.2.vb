@@ -273,7 +273,7 @@ Partial Public Class Haubtansicht
         End If
 
         ' Adds a trailing backslash so the file name can be appended directly.
-        If Right(KMLGPXpfad, 1) <> "\" Then KMLGPXpfad = KMLGPXpfad & "\"
+        If Microsoft.VisualBasic.Right(KMLGPXpfad, 1) <> "\" Then KMLGPXpfad = KMLGPXpfad & "\"
 
         Dim ApPfad As String
         ApPfad = System.AppDomain.CurrentDomain.BaseDirectory
@@ -439,7 +439,7 @@ Partial Public Class Haubtansicht
         End If
 
         ' Adds a trailing backslash so the file name can be appended directly.
-        If Right(KMLGPXpfad, 1) <> "\" Then KMLGPXpfad = KMLGPXpfad & "\"
+        If Microsoft.VisualBasic.Right(KMLGPXpfad, 1) <> "\" Then KMLGPXpfad = KMLGPXpfad & "\"
 
         Dim ApPfad As String
         ApPfad = System.AppDomain.CurrentDomain.BaseDirectory

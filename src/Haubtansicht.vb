@@ -323,6 +323,7 @@ Partial Public Class Haubtansicht
                 Viewer.WindowState = FormWindowState.Minimized
                 Viewer.Show()
                 Viewer.ToolStripTextBox1.Text = db_Kennung
+                db_IstVorhanden = Viewer.EvvedexDataGridView.RowCount > 0
                 If Viewer.EvvedexDataGridView.RowCount > 0 Then
                     If German Then
                         ViewDS.Text = "vorhanden in DB"
@@ -464,7 +465,7 @@ Partial Public Class Haubtansicht
             If ret = vbYes Then Close()
         End If
     End Sub
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click, StarteFluganimationToolStripMenuItem.Click
         ' The range controls are disabled while the animation plays, and the stop and pause
         ' buttons enable them again.
         SetRange.Enabled = False
@@ -472,7 +473,7 @@ Partial Public Class Haubtansicht
         Button2.Enabled = False
         PlayFlugAnimation()
     End Sub
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click, BeendeFluiganimationToolStripMenuItem.Click
         'Animationen Anhalten
         SetRange.Enabled = True
         Button1.Enabled = True
@@ -483,7 +484,7 @@ Partial Public Class Haubtansicht
         AniPause = False
         Animation = False
     End Sub
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click, PauseFluganimationToolStripMenuItem.Click
         'Animationen Pausieren
         SetRange.Enabled = True
         Button1.Enabled = True
@@ -494,14 +495,14 @@ Partial Public Class Haubtansicht
     End Sub
     ''' <summary>
     ''' Checking the box hides the coordinates and file path and masks the ID. Unchecking it shows
-    ''' var_DateTime in DB_Kennzahl, not db_Kennung.
+    ''' them again, with the flight ID db_Kennung back in DB_Kennzahl.
     ''' </summary>
     Private Sub Chk_vertraulich_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk_vertraulich.CheckedChanged
         If Chk_vertraulich.Checked = False Then
             txt_Longitude.Visible = True
             txt_Latitude.Visible = True
             ToolStripStatusLabel1.Text = Logfile
-            DB_Kennzahl.Text = var_DateTime
+            DB_Kennzahl.Text = db_Kennung
 
         Else
             txt_Longitude.Visible = False

@@ -976,6 +976,7 @@ Module Module3
                     Viewer.WindowState = FormWindowState.Minimized
                     Viewer.Show()
                     Viewer.ToolStripTextBox1.Text = db_Kennung
+                    db_IstVorhanden = Viewer.EvvedexDataGridView.RowCount > 0
 
                     ' RowCount is read directly after the search text is set, so this relies on
                     ' Viewer having filtered its grid by then.

@@ -1,0 +1,3 @@
+Public Class Lizenz
+
+End Class
