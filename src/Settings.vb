@@ -1,3 +1,141 @@
+Imports System.IO
+
 Public Class Settings
+
+    Private Sub Settings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ' Die Steuerelemente zeigen die aktuellen Einstellungen aus Module1.
+        RadioButton1.Checked = German
+        RadioButton2.Checked = Not German
+
+        TextBox1.Text = Logpfad
+        TextBox2.Text = KMLGPXpfad
+        TextBox3.Text = MAPpfad
+
+        TextBox4.Text = var_GE_MaxHoehe
+        TextBox5.Text = var_EN_MaxHoehe
+        TextBox6.Text = var_GE_maxTemp
+        TextBox7.Text = var_EN_maxTemp
+        NumericUpDown1.Value = CInt(Val(var_minSatelliten))
+
+        ' A map index the list does not hold selects its first entry.
+        If CInt(var_VorzugsKarteIndex) >= 0 And CInt(var_VorzugsKarteIndex) < ComboBox1.Items.Count Then
+            ComboBox1.SelectedIndex = CInt(var_VorzugsKarteIndex)
+        Else
+            ComboBox1.SelectedIndex = 0
+        End If
+
+        CheckBox1.Checked = CBool(var_HomePoint)
+        CheckBox2.Checked = CBool(var_LandePunkt)
+        CheckBox4.Checked = CBool(var_Speed)
+        CheckBox5.Checked = CBool(var_FlugHoehe)
+
+        Select Case Val(var_Flugsymbole)
+            Case 1 : RadioButton4.Checked = True
+            Case 2 : RadioButton5.Checked = True
+            Case Else : RadioButton3.Checked = True
+        End Select
+
+        CheckBox3.Checked = CBool(var_PruefenDB)
+        CheckBox17.Checked = CBool(var_UpdateCheck)
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        'Ordner für die Logdateien
+        FolderBrowserDialog1.SelectedPath = TextBox1.Text
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then TextBox1.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        'Ordner für KML- und GPX-Dateien
+        FolderBrowserDialog1.SelectedPath = TextBox2.Text
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then TextBox2.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        'Ordner für die Kartenbilder; DBFormular hängt den Dateinamen ohne Trenner an, daher
+        'endet der Pfad mit "\".
+        FolderBrowserDialog1.SelectedPath = TextBox3.Text
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then TextBox3.Text = FolderBrowserDialog1.SelectedPath & "\"
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+
+        German = RadioButton1.Checked
+
+        Logpfad = TextBox1.Text
+        KMLGPXpfad = TextBox2.Text
+        MAPpfad = TextBox3.Text
+
+        var_GE_MaxHoehe = TextBox4.Text
+        var_EN_MaxHoehe = TextBox5.Text
+        var_GE_maxTemp = TextBox6.Text
+        var_EN_maxTemp = TextBox7.Text
+        var_minSatelliten = CStr(NumericUpDown1.Value)
+
+        var_VorzugsKarteIndex = ComboBox1.SelectedIndex
+        var_StandartMap = ComboBox1.Text
+
+        var_HomePoint = CheckBox1.Checked
+        var_LandePunkt = CheckBox2.Checked
+        var_Speed = CheckBox4.Checked
+        var_FlugHoehe = CheckBox5.Checked
+
+        If RadioButton4.Checked Then
+            var_Flugsymbole = "1"
+        ElseIf RadioButton5.Checked Then
+            var_Flugsymbole = "2"
+        Else
+            var_Flugsymbole = "0"
+        End If
+
+        var_PruefenDB = CheckBox3.Checked
+        var_UpdateCheck = CheckBox17.Checked
+
+        SchreibeIni()
+
+        If German Then SetzeGerman() Else SetzeEnglisch()
+
+        ' Hide keeps this instance, so the texts of the chosen language stay on it for the next
+        ' Show; a modal first-start dialog ends here as well.
+        Me.Hide()
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes every key LoadIni reads to AlbeTor.Ini in sAppPath, one KEY=value line each.
+    ''' Transparent is read through Val, so it is written as a number (1 or 0).
+    ''' </summary>
+    Private Sub SchreibeIni()
+        Dim aStreamWriter As New StreamWriter(sAppPath + "\AlbeTor.Ini", False)
+        With aStreamWriter
+            .WriteLine("LogPfad=" & Logpfad)
+            .WriteLine("KMLGPXPfad=" & KMLGPXpfad)
+            .WriteLine("MAPpfad=" & MAPpfad)
+            .WriteLine("GE_maxHoehe=" & var_GE_MaxHoehe)
+            .WriteLine("EN_maxHoehe=" & var_EN_MaxHoehe)
+            .WriteLine("GE_maxTemp=" & var_GE_maxTemp)
+            .WriteLine("EN_maxTemp=" & var_EN_maxTemp)
+            .WriteLine("minSatelliten=" & var_minSatelliten)
+            .WriteLine("1mph=" & var_mph)
+            .WriteLine("1feet=" & var_feet)
+            .WriteLine("1Celsius=" & var_fahr)
+            .WriteLine("StandartMap=" & CStr(var_StandartMap))
+            .WriteLine("HomePointMarker=" & CStr(var_HomePoint))
+            .WriteLine("LandePunktMarker=" & CStr(var_LandePunkt))
+            .WriteLine("SpeedMarker=" & CStr(var_Speed))
+            .WriteLine("FlugHoeheMarker=" & CStr(var_FlugHoehe))
+            .WriteLine("Flugsymbol=" & CStr(var_Flugsymbole))
+            .WriteLine("UpdateCheck=" & CStr(var_UpdateCheck))
+            .WriteLine("PruefenDB=" & CStr(var_PruefenDB))
+            .WriteLine("VFarbeKarte=" & CStr(var_VGFarbIndex))
+            .WriteLine("Transparent=" & If(var_transparent, "1", "0"))
+            .WriteLine("HFarbeKarte=" & CStr(var_Farbe))
+            .WriteLine("VorzugsKarte=" & CStr(var_VorzugsKarteIndex))
+            .WriteLine("Sprache=" & CStr(German))
+            .Close()
+        End With
+    End Sub
 
 End Class
