@@ -51,7 +51,7 @@ Partial Class Settings
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
-        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
@@ -68,7 +68,6 @@ Partial Class Settings
         Me.CheckBox17 = New System.Windows.Forms.CheckBox()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.SuspendLayout()
@@ -348,15 +347,14 @@ Partial Class Settings
         Me.Label13.Text = "min. Sats"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'NumericUpDown1
+        'TextBox8
         '
-        Me.NumericUpDown1.BackColor = System.Drawing.Color.Khaki
-        Me.NumericUpDown1.Location = New System.Drawing.Point(160, 271)
-        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
-        Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(50, 20)
-        Me.NumericUpDown1.TabIndex = 28
-        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TextBox8.BackColor = System.Drawing.Color.Khaki
+        Me.TextBox8.Location = New System.Drawing.Point(160, 271)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(50, 20)
+        Me.TextBox8.TabIndex = 28
+        Me.TextBox8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label33
         '
@@ -521,7 +519,6 @@ Partial Class Settings
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightGray
         Me.ClientSize = New System.Drawing.Size(520, 562)
-        Me.ControlBox = False
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.CheckBox17)
         Me.Controls.Add(Me.CheckBox3)
@@ -530,7 +527,7 @@ Partial Class Settings
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label33)
-        Me.Controls.Add(Me.NumericUpDown1)
+        Me.Controls.Add(Me.TextBox8)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.Label31)
         Me.Controls.Add(Me.Label10)
@@ -566,7 +563,6 @@ Partial Class Settings
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Einstellungen"
         Me.TopMost = True
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
@@ -604,7 +600,7 @@ Partial Class Settings
     Friend WithEvents Label10 As Label
     Friend WithEvents Label31 As Label
     Friend WithEvents Label13 As Label
-    Friend WithEvents NumericUpDown1 As NumericUpDown
+    Friend WithEvents TextBox8 As TextBox
     Friend WithEvents Label33 As Label
     Friend WithEvents Label5 As Label
     Friend WithEvents ComboBox1 As ComboBox

@@ -16,7 +16,7 @@ Public Class Settings
         TextBox5.Text = var_EN_MaxHoehe
         TextBox6.Text = var_GE_maxTemp
         TextBox7.Text = var_EN_maxTemp
-        NumericUpDown1.Value = CInt(Val(var_minSatelliten))
+        TextBox8.Text = var_minSatelliten
 
         ' A map index the list does not hold selects its first entry.
         If CInt(var_VorzugsKarteIndex) >= 0 And CInt(var_VorzugsKarteIndex) < ComboBox1.Items.Count Then
@@ -72,7 +72,7 @@ Public Class Settings
         var_EN_MaxHoehe = TextBox5.Text
         var_GE_maxTemp = TextBox6.Text
         var_EN_maxTemp = TextBox7.Text
-        var_minSatelliten = CStr(NumericUpDown1.Value)
+        var_minSatelliten = TextBox8.Text
 
         var_VorzugsKarteIndex = ComboBox1.SelectedIndex
         var_StandartMap = ComboBox1.Text
@@ -97,9 +97,10 @@ Public Class Settings
 
         If German Then SetzeGerman() Else SetzeEnglisch()
 
-        ' Hide keeps this instance, so the texts of the chosen language stay on it for the next
-        ' Show; a modal first-start dialog ends here as well.
-        Me.Hide()
+        ' Shown with Show, Hide keeps this instance and the texts of the chosen language for the
+        ' next Show (Close would dispose it). The modal first-start dialog ends with Close, which
+        ' only hides it; under Mono, Hide would leave the main window disabled.
+        If Me.Modal Then Me.Close() Else Me.Hide()
 
     End Sub
 
