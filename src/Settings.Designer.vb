@@ -381,7 +381,7 @@ Partial Class Settings
         Me.ComboBox1.BackColor = System.Drawing.Color.Khaki
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"BingHybridMap", "BingSatelliteMap", "BingMap", "OpenStreetMap"})
+        Me.ComboBox1.Items.AddRange(New Object() {"BingHybrid", "BingSatellite", "BingMap", "OpenStreetMap"})
         Me.ComboBox1.Location = New System.Drawing.Point(160, 303)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
@@ -459,7 +459,7 @@ Partial Class Settings
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(68, 17)
         Me.RadioButton3.TabIndex = 0
-        Me.RadioButton3.Text = "Symbol 1"
+        Me.RadioButton3.Text = "●"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'RadioButton4
@@ -469,7 +469,7 @@ Partial Class Settings
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(68, 17)
         Me.RadioButton4.TabIndex = 1
-        Me.RadioButton4.Text = "Symbol 2"
+        Me.RadioButton4.Text = "✕"
         Me.RadioButton4.UseVisualStyleBackColor = True
         '
         'RadioButton5
@@ -479,7 +479,7 @@ Partial Class Settings
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(68, 17)
         Me.RadioButton5.TabIndex = 2
-        Me.RadioButton5.Text = "Symbol 3"
+        Me.RadioButton5.Text = "◆"
         Me.RadioButton5.UseVisualStyleBackColor = True
         '
         'CheckBox3

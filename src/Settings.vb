@@ -2,9 +2,10 @@ Imports System.IO
 
 Public Class Settings
 
-    Private Sub Settings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Settings_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then Exit Sub
 
-        ' Die Steuerelemente zeigen die aktuellen Einstellungen aus Module1.
+        ' Bei jedem Öffnen zeigen die Steuerelemente die aktuellen Einstellungen aus Module1.
         RadioButton1.Checked = German
         RadioButton2.Checked = Not German
 
@@ -18,12 +19,11 @@ Public Class Settings
         TextBox7.Text = var_EN_maxTemp
         TextBox8.Text = var_minSatelliten
 
-        ' A map index the list does not hold selects its first entry.
-        If CInt(var_VorzugsKarteIndex) >= 0 And CInt(var_VorzugsKarteIndex) < ComboBox1.Items.Count Then
-            ComboBox1.SelectedIndex = CInt(var_VorzugsKarteIndex)
-        Else
-            ComboBox1.SelectedIndex = 0
-        End If
+        ' As in BigMap: StandartMap "0" stands for the first map, any other value for the map
+        ' VorzugsKarte; an index the list does not hold selects the first.
+        Dim Karte As Integer = If(CStr(var_StandartMap) = "0", 0, CInt(var_VorzugsKarteIndex))
+        If Karte < 0 Or Karte >= ComboBox1.Items.Count Then Karte = 0
+        ComboBox1.SelectedIndex = Karte
 
         CheckBox1.Checked = CBool(var_HomePoint)
         CheckBox2.Checked = CBool(var_LandePunkt)
@@ -75,7 +75,7 @@ Public Class Settings
         var_minSatelliten = TextBox8.Text
 
         var_VorzugsKarteIndex = ComboBox1.SelectedIndex
-        var_StandartMap = ComboBox1.Text
+        var_StandartMap = CStr(ComboBox1.SelectedIndex)
 
         var_HomePoint = CheckBox1.Checked
         var_LandePunkt = CheckBox2.Checked
@@ -97,11 +97,20 @@ Public Class Settings
 
         If German Then SetzeGerman() Else SetzeEnglisch()
 
-        ' Shown with Show, Hide keeps this instance and the texts of the chosen language for the
-        ' next Show (Close would dispose it). The modal first-start dialog ends with Close, which
-        ' only hides it; under Mono, Hide would leave the main window disabled.
-        If Me.Modal Then Me.Close() Else Me.Hide()
+        Me.Close()
 
+    End Sub
+
+    ''' <summary>
+    ''' Shown with Show, closing only hides the window: it keeps the texts of the language shown for
+    ''' the next Show. The modal first-start dialog closes as usual (Close only hides it as well; under
+    ''' Mono, Hide would leave the main window disabled).
+    ''' </summary>
+    Private Sub Settings_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason = CloseReason.UserClosing And Not Modal Then
+            e.Cancel = True
+            Hide()
+        End If
     End Sub
 
     ''' <summary>
