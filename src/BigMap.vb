@@ -88,12 +88,12 @@ Public Class BigMap
         Next
 
         If Flugbereich IsNot Nothing Then
-            If var_HomePoint Then Markierungen.Markers.Add(New Kartenmarker(Start, Color.Green, 0, "Start", "Home"))
-            If var_LandePunkt Then Markierungen.Markers.Add(New Kartenmarker(Landung, Color.Red, 0, "Landung", "Landing"))
-            If var_Speed Then Markierungen.Markers.Add(New Kartenmarker(Schnellster, Color.Blue, 0, "max. Geschwindigkeit", "max. speed"))
-            If var_FlugHoehe Then Markierungen.Markers.Add(New Kartenmarker(Hoechster, Color.DarkOrange, 0, "max. Flughöhe", "max. ascent"))
+            If var_HomePoint Then Markiere(Start, Color.Green, "Start", "Home")
+            If var_LandePunkt Then Markiere(Landung, Color.Red, "Landung", "Landing")
+            If var_Speed Then Markiere(Schnellster, Color.Blue, "max. Geschwindigkeit", "max. speed")
+            If var_FlugHoehe Then Markiere(Hoechster, Color.DarkOrange, "max. Flughöhe", "max. ascent")
         End If
-        Flugsymbol = New Kartenmarker(GMap1.Position, Color.Magenta, CInt(Val(var_Flugsymbole)))
+        Flugsymbol = New Kartenmarker(GMap1.Position, Color.Magenta, CInt(Val(var_Flugsymbole)), 0)
         Markierungen.Markers.Add(Flugsymbol)
 
         SetzeFarben()
@@ -101,14 +101,23 @@ Public Class BigMap
         GMap1.ReloadMap()
     End Sub
 
+    ' A marker with its name on the next free line beside the markers already on the same point.
+    Private Sub Markiere(Punkt As PointLatLng, Farbe As Color, Deutsch As String, Englisch As String)
+        Dim Zeile As Integer = Markierungen.Markers.Where(Function(m) m.Position.Equals(Punkt)).Count()
+        Markierungen.Markers.Add(New Kartenmarker(Punkt, Farbe, 0, Zeile, Deutsch, Englisch))
+    End Sub
+
     ''' <summary>
     ''' With the automatic zoom, the zoom at which the whole flight stays in view from any of its
-    ''' positions: the flight's area doubled around its middle. Without it, the standard zoom.
+    ''' positions: the flight's area doubled around its middle. The map stays on the position.
+    ''' Without it, the standard zoom.
     ''' </summary>
     Private Sub Zoomen()
         If AutoZoom And Flugbereich IsNot Nothing Then
             Dim b As RectLatLng = Flugbereich.Value
+            Dim Hier As PointLatLng = GMap1.Position
             GMap1.SetZoomToFitRect(RectLatLng.FromLTRB(b.Lng - b.WidthLng / 2, b.Lat + b.HeightLat / 2, b.Lng + b.WidthLng * 1.5, b.Lat - b.HeightLat * 1.5))
+            GMap1.Position = Hier
         Else
             GMap1.Zoom = StandardZoom
         End If
@@ -141,6 +150,35 @@ Public Class BigMap
             Hintergrundmenue(i).Checked = (i = var_Farbe)
             Vordergrundmenue(i).Checked = (i = var_VGFarbIndex)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The picture of the window that the manual entry form stores. Mono's DrawToBitmap draws a
+    ''' control without the controls on it, so there each control is drawn in its place, back to front.
+    ''' </summary>
+    Public Shadows Sub DrawToBitmap(bitmap As Bitmap, targetBounds As Rectangle)
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            MyBase.DrawToBitmap(bitmap, targetBounds)
+            Exit Sub
+        End If
+        Using g As Graphics = Graphics.FromImage(bitmap)
+            g.SetClip(targetBounds)
+            Dim Innen As Point = PointToScreen(Point.Empty)
+            Zeichne(Me, g, New Point(targetBounds.X + Innen.X - Left, targetBounds.Y + Innen.Y - Top))
+        End Using
+    End Sub
+
+    Private Sub Zeichne(Element As Control, g As Graphics, Ort As Point)
+        Dim Zustand As Drawing2D.GraphicsState = g.Save()
+        g.TranslateTransform(Ort.X, Ort.Y)
+        g.IntersectClip(New Rectangle(Point.Empty, Element.ClientSize))
+        Dim Flaeche As New PaintEventArgs(g, New Rectangle(Point.Empty, Element.ClientSize))
+        InvokePaintBackground(Element, Flaeche)
+        InvokePaint(Element, Flaeche)
+        For i As Integer = Element.Controls.Count - 1 To 0 Step -1
+            If Element.Controls(i).Visible Then Zeichne(Element.Controls(i), g, Element.Controls(i).Location)
+        Next
+        g.Restore(Zustand)
     End Sub
 
     '=================================  Wiedergabe: die Knöpfe des Hauptfensters
@@ -216,19 +254,22 @@ Public Class BigMap
 
     ''' <summary>
     ''' A marker of this window: a dot in its colour with its name in the language shown, or for the
-    ''' flight symbol the shape the setting Flugsymbol chooses (0 dot, 1 cross, 2 diamond).
+    ''' flight symbol the shape the setting Flugsymbol chooses (0 dot, 1 cross, 2 diamond). Zeile moves
+    ''' the name down a line.
     ''' </summary>
     Private Class Kartenmarker
         Inherits GMapMarker
 
         Private ReadOnly Farbe As Color
         Private ReadOnly Symbol As Integer
+        Private ReadOnly Zeile As Integer
         Private ReadOnly Namen() As String
 
-        Public Sub New(Punkt As PointLatLng, Farbe As Color, Symbol As Integer, ParamArray Namen() As String)
+        Public Sub New(Punkt As PointLatLng, Farbe As Color, Symbol As Integer, Zeile As Integer, ParamArray Namen() As String)
             MyBase.New(Punkt)
             Me.Farbe = Farbe
             Me.Symbol = Symbol
+            Me.Zeile = Zeile
             Me.Namen = Namen
         End Sub
 
@@ -245,7 +286,7 @@ Public Class BigMap
                     Case Else
                         g.FillEllipse(Pinsel, x - 6, y - 6, 12, 12)
                 End Select
-                If Namen.Length = 2 Then g.DrawString(If(German, Namen(0), Namen(1)), SystemFonts.DefaultFont, Pinsel, x + 8, y - 6)
+                If Namen.Length = 2 Then g.DrawString(If(German, Namen(0), Namen(1)), SystemFonts.DefaultFont, Pinsel, x + 8, y - 6 + 14 * Zeile)
             End Using
         End Sub
     End Class

@@ -71,7 +71,7 @@ Module Module1
     Public var_PruefenDB As Boolean = False
     Public var_VGFarbIndex As Integer = 0
     Public var_transparent As Boolean = True
-    Public var_Farbe As Integer = 0
+    Public var_Farbe As Integer = 1
     Public var_VorzugsKarteIndex As Integer = 0
 
     ' The database existence check follows the setting PruefenDB.
