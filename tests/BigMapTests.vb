@@ -44,10 +44,11 @@ Public Class BigMapTests
                   var_GE_MaxHoehe = "120"
                   var_GE_maxTemp = "60"
                   ' Closing only hides it, so the menu shows the same window again.
-                  Karte.Close()
-                  Assert.False(Karte.IsDisposed)
+                  Dim Fenster As BigMap = Karte
+                  Fenster.Close()
                   Haupt.BingHybridMapToolStripMenuItem1.PerformClick()
-                  Assert.True(Karte.Visible)
+                  Assert.Same(Fenster, Karte)
+                  Assert.True(Fenster.Visible)
               End Sub)
     End Sub
 
