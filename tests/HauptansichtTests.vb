@@ -153,6 +153,20 @@ Public Class HauptansichtTests
     End Sub
 
     <Fact>
+    Public Sub FensterGroesseSkaliertDieControls()
+        StarteHaupt()
+        AufUI(Sub()
+                  Dim Vorher As Rectangle = Haupt.HScrollBar1.Bounds
+                  Dim Groesse As Size = Haupt.Size
+                  Haupt.Width += Haupt.ClientSize.Width
+                  Assert.InRange(Haupt.HScrollBar1.Left, 2 * Vorher.Left - 2, 2 * Vorher.Left + 2)
+                  Assert.InRange(Haupt.HScrollBar1.Width, 2 * Vorher.Width - 2, 2 * Vorher.Width + 2)
+                  Haupt.Size = Groesse
+                  Assert.Equal(Vorher, Haupt.HScrollBar1.Bounds)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExtrasWechseltDieSprache()
         StarteHaupt()
         AufUI(Sub()
