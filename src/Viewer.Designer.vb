@@ -113,7 +113,7 @@ Partial Class Viewer
         '
         Me.ToolStripTextBox1.BackColor = System.Drawing.Color.Khaki
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
-        Me.ToolStripTextBox1.Size = New System.Drawing.Size(250, 25)
+        Me.ToolStripTextBox1.Size = New System.Drawing.Size(300, 25)
         Me.ToolStripTextBox1.Text = "Hier bitte Suchtext eingeben!"
         '
         'EvvedexDataGridView

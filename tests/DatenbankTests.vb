@@ -62,25 +62,26 @@ Public Class DatenbankTests
     End Sub
 
     <Fact>
-    Public Sub AufEnglischEnglischePlatzhalterUndWarnung()
+    Public Sub AufEnglischZuLangAbgewiesenDannGespeichertDannGewarnt()
         LoescheDatenbank()
         LadeLog(SchreibeLog(9))
         Dim Meldungen As New List(Of String)
         Try
             AufUI(Sub() SetzeEnglisch())
-            For i As Integer = 1 To 2
+            For Each AENr As String In {New String("7"c, 31), "AE-7", "AE-7"}
                 Meldungen.AddRange(MitDialogen(Sub()
                                                    Haupt.ToolStripButton27.PerformClick()
-                                                   My.MyProject.Forms.DBFormular.TextBox2.Text = "AE-7"
+                                                   My.MyProject.Forms.DBFormular.TextBox2.Text = AENr
                                                    My.MyProject.Forms.DBFormular.Button3.PerformClick()
                                                End Sub, "OK"))
             Next
         Finally
             AufUI(Sub() SetzeGerman())
         End Try
-        ' No map was fetched, so the row is stored without the message of a saved picture.
-        Assert.Equal({"Error: These flight data have already been added To the database!" & vbNewLine & "Duplicate entries are Not allowed."}, Meldungen)
-        Dim Flug = Gespeichert()(0)
+        ' AE-Nr holds 30 characters. No map was fetched, so the stored row brings no message.
+        Assert.Equal({": Das Feld ist zu klein für die Datenmenge, die Sie hinzufügen wollten.",
+                      "Error: These flight data have already been added To the database!" & vbNewLine & "Duplicate entries are Not allowed."}, Meldungen)
+        Dim Flug = Gespeichert().Single()
         Assert.Equal("no data available", Flug.FlugOrt)
         Assert.Equal("AE-7", Flug.AENr)
         Assert.Equal("not required", Flug.AEStatus)

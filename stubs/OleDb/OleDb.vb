@@ -62,7 +62,6 @@ Namespace Global.System.Data.OleDb
     End Enum
 
     Public Class OleDbParameter
-        Public Property ParameterName As String
         Public Property Value As Object
     End Class
 
@@ -70,7 +69,7 @@ Namespace Global.System.Data.OleDb
         Inherits Global.System.Collections.ObjectModel.Collection(Of OleDbParameter)
 
         Public Function AddWithValue(parameterName As String, value As Object) As OleDbParameter
-            Dim Parameter As New OleDbParameter With {.ParameterName = parameterName, .Value = value}
+            Dim Parameter As New OleDbParameter With {.Value = value}
             Add(Parameter)
             Return Parameter
         End Function
