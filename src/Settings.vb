@@ -114,15 +114,23 @@ Public Class Settings
     End Sub
 
     ''' <summary>
+    ''' The program's folder is written empty, which LoadIni takes for it: written out, LoadIni would
+    ''' read it back upper-cased, which names no folder where names are case-sensitive.
+    ''' </summary>
+    Private Function Ordner(Pfad As String) As String
+        Return If(Pfad.TrimEnd("\"c, "/"c) = Application.StartupPath, "", Pfad)
+    End Function
+
+    ''' <summary>
     ''' Writes every key LoadIni reads to AlbeTor.Ini in sAppPath, one KEY=value line each.
     ''' Transparent is read through Val, so it is written as a number (1 or 0).
     ''' </summary>
     Private Sub SchreibeIni()
         Dim aStreamWriter As New StreamWriter(sAppPath + "\AlbeTor.Ini", False)
         With aStreamWriter
-            .WriteLine("LogPfad=" & Logpfad)
-            .WriteLine("KMLGPXPfad=" & KMLGPXpfad)
-            .WriteLine("MAPpfad=" & MAPpfad)
+            .WriteLine("LogPfad=" & Ordner(Logpfad))
+            .WriteLine("KMLGPXPfad=" & Ordner(KMLGPXpfad))
+            .WriteLine("MAPpfad=" & Ordner(MAPpfad))
             .WriteLine("GE_maxHoehe=" & var_GE_MaxHoehe)
             .WriteLine("EN_maxHoehe=" & var_EN_MaxHoehe)
             .WriteLine("GE_maxTemp=" & var_GE_maxTemp)

@@ -78,6 +78,7 @@ Public Class SettingsTests
                       With Einstellungen
                           Assert.Equal({var_GE_MaxHoehe, var_EN_MaxHoehe, var_minSatelliten}, { .TextBox4.Text, .TextBox5.Text, .TextBox8.Text})
                           .TextBox1.Text = "C:\LOGS"
+                          .TextBox2.Text = Application.StartupPath & "\"
                           .TextBox4.Text = "5"
                           .TextBox5.Text = "33"
                           .TextBox8.Text = "9"
@@ -93,12 +94,13 @@ Public Class SettingsTests
                       Assert.Equal(Color.Orange, Haupt.txt_ascent.BackColor)
                       Assert.Equal(Color.Red, Haupt.txt_NumberOfSat.BackColor)
                       Assert.Equal("True", var_Existenzpruefung)
-                      var_GE_MaxHoehe = "" : var_EN_MaxHoehe = "" : var_minSatelliten = "" : Logpfad = ""
+                      var_GE_MaxHoehe = "" : var_EN_MaxHoehe = "" : var_minSatelliten = "" : Logpfad = "" : KMLGPXpfad = "X"
                       var_VorzugsKarteIndex = 0 : var_StandartMap = "0" : var_HomePoint = True : var_Flugsymbole = "0"
                       var_PruefenDB = False : var_UpdateCheck = False : var_transparent = False
                       LoadIni()
                       Assert.Equal({"5", "33", "9", "C:\LOGS", "2", "2"}, {var_GE_MaxHoehe, var_EN_MaxHoehe, var_minSatelliten, Logpfad, var_StandartMap, var_Flugsymbole})
                       Assert.Equal(2, var_VorzugsKarteIndex)
+                      Assert.Equal(Application.StartupPath, KMLGPXpfad)
                       Assert.False(var_HomePoint)
                       Assert.True(var_PruefenDB)
                       Assert.True(var_UpdateCheck)
@@ -106,6 +108,7 @@ Public Class SettingsTests
                       Assert.True(German)
                   End Sub)
             Assert.Contains("Transparent=1", Ini())
+            Assert.Contains("KMLGPXPfad=", IO.File.ReadAllLines(sAppPath & "\AlbeTor.Ini"))
             Assert.Contains("Sprache=True", Ini())
         Finally
             Zuruecksetzen()
