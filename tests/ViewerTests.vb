@@ -101,9 +101,20 @@ Public Class ViewerTests
         var_PruefenDB = True
         Try
             LadeLog(SchreibeLog(12))
-            AufUI(Sub() Assert.Equal("vorhanden in DB", Haupt.ViewDS.Text))
+            AufUI(Sub()
+                      Assert.Equal("vorhanden in DB", Haupt.ViewDS.Text)
+                      ' The language switch tells the status from the check's result.
+                      SetzeEnglisch()
+                      Assert.Equal("exist in database", Haupt.ViewDS.Text)
+                      Assert.False(Haupt.ToolStripButton27.Enabled)
+                  End Sub)
             LadeLog(SchreibeLog(7))
-            AufUI(Sub() Assert.Equal("nicht in DB vorhanden", Haupt.ViewDS.Text))
+            AufUI(Sub()
+                      Assert.Equal("not available in DB", Haupt.ViewDS.Text)
+                      SetzeGerman()
+                      Assert.Equal("nicht in Datenbank", Haupt.ViewDS.Text)
+                      Assert.True(Haupt.ToolStripButton27.Enabled)
+                  End Sub)
         Finally
             var_PruefenDB = False
         End Try
