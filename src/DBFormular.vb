@@ -47,9 +47,9 @@ Public Class DBFormular
         Dim Flugkennung As String = TextBox4.Text
         Dim Bemerkung As String = TextBox11.Text
 
-        Dim maxHoehe As String = TextBox19.Text
         ' Val reads only the leading number and always takes a period as the decimal point, and
         ' Int rounds down. For example, "12.7 km/h" becomes "12", and an empty box becomes "0".
+        Dim maxHoehe As String = Format(Int(Val(TextBox19.Text)), "#0")
         Dim maxSpeed As String = Format(Int(Val(TextBox18.Text)), "#0")
         Dim FlugDauer As String = TextBox12.Text
         Dim MaxSats As String = TextBox21.Text

@@ -723,6 +723,7 @@ Partial Public Class Haubtansicht
                     BigMap.Label2.Visible = True
                 Else
                     txt_ascent.BackColor = Color.Transparent
+                    BigMap.Label9.BackColor = txt_ascent.BackColor
                     BigMap.Label2.Visible = False
                 End If
             Else
@@ -732,6 +733,7 @@ Partial Public Class Haubtansicht
                     BigMap.Label2.Visible = True
                 Else
                     txt_ascent.BackColor = Color.Transparent
+                    BigMap.Label9.BackColor = txt_ascent.BackColor
                     BigMap.Label2.Visible = False
                 End If
             End If

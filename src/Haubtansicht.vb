@@ -293,6 +293,7 @@ Partial Public Class Haubtansicht
 
             Next cnt
             'max. Anzahl der Satelliten ermitteln.
+            db_maxSats = ""
             For cnt As Long = 1 To AnzahlDatensaetze - 1
                 Dim Felder() As String = Split(sLines(cnt), ",")
                 ' The UBound check skips lines too short to have a satellite field. Val makes the
@@ -305,6 +306,7 @@ Partial Public Class Haubtansicht
 
             Chk_vertraulich.Enabled = True
             KMLtext.Text = ""
+            GPXtext.Text = ""
             LogDatum = ""
             ' By this point SatzArray has been reassigned by the loop above and by the scroll
             ' handler, so the date may come from a later record than the time taken from record 1.

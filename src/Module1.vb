@@ -136,6 +136,7 @@ Module Module1
     ''' <summary>
     ''' Replays the flight: steps the scroll bar by var_Step records from the current record to the
     ''' end (in range mode between Button1's and Button2's record) until pause or stop is pressed.
+    ''' After a stop it starts again from the first record.
     ''' </summary>
     Sub PlayFlugAnimation()
         With Haubtansicht
@@ -145,7 +146,7 @@ Module Module1
                 Anfang = Val(.Button1.Text)
                 Ende = Val(.Button2.Text)
             End If
-            If .HScrollBar1.Value < Anfang Or .HScrollBar1.Value >= Ende Then .HScrollBar1.Value = Anfang
+            If AniStop Or .HScrollBar1.Value < Anfang Or .HScrollBar1.Value >= Ende Then .HScrollBar1.Value = Anfang
             AniStop = False
             AniPause = False
             Animation = True

@@ -94,7 +94,7 @@ Module Module3
                     If KMLGPXpfad = "" Then KMLGPXpfad = Application.StartupPath
                 ElseIf InStr(a_Searchstring, UCase("MAPpfad=")) <> 0 Then
                     MAPpfad = Right(a_Searchstring, Len(a_Searchstring) - Len("MAPpfad="))
-                    If MAPpfad = "" Then MAPpfad = Application.StartupPath
+                    If MAPpfad = "" Then MAPpfad = Application.StartupPath & Path.DirectorySeparatorChar
                 ElseIf InStr(a_Searchstring, UCase("GE_maxHoehe=")) <> 0 Then : var_GE_MaxHoehe = Right(a_Searchstring, Len(a_Searchstring) - Len("GE_maxHoehe="))
                 ElseIf InStr(a_Searchstring, UCase("EN_maxHoehe=")) <> 0 Then : var_EN_MaxHoehe = Right(a_Searchstring, Len(a_Searchstring) - Len("EN_maxHoehe="))
                 ElseIf InStr(a_Searchstring, UCase("GE_maxTemp=")) <> 0 Then : var_GE_maxTemp = Right(a_Searchstring, Len(a_Searchstring) - Len("GE_maxTemp="))
@@ -933,6 +933,7 @@ Module Module3
                     End If
                 Next
 
+                db_maxSats = ""
                 For i = 1 To AnzahlDatensaetze - 1
                     Dim satsArray() As String = Split(sLines(i), ",")
                     ' Rows with fewer than 14 fields are skipped instead of throwing.
@@ -952,6 +953,7 @@ Module Module3
                 Animation = False
                 .Chk_vertraulich.Enabled = True
                 .KMLtext.Text = ""
+                .GPXtext.Text = ""
 
                 LogDatum = "" '<> Datum wie 20160409
                 ' SatzArray here is the row last split by the search loop above, not necessarily

@@ -43,6 +43,8 @@ Public Class BigMapTests
                   Assert.Equal(Color.Red, Karte.Label6.BackColor)
                   var_GE_MaxHoehe = "120"
                   var_GE_maxTemp = "60"
+                  Haupt.HScrollBar1.Value = 7
+                  Assert.Equal(Color.Transparent, Karte.Label9.BackColor)
                   ' Closing only hides it, so the menu shows the same window again.
                   Dim Fenster As BigMap = Karte
                   Fenster.Close()

@@ -42,7 +42,7 @@ Public Class DatenbankTests
         Assert.Equal("03.02.2018", Flug.FlugDatum)
         Assert.Equal("08:11:11", Flug.FlugUhrzeit)
         Assert.Equal("12", Flug.AnzahlDS)
-        Assert.Equal("33.53", Flug.maxHoehe)
+        Assert.Equal("33", Flug.maxHoehe)
         Assert.Equal("17", Flug.maxSpeed)
         Assert.Equal("11", Flug.maxSats)
         Assert.Equal("00:00:11", Flug.FlugDauer)
@@ -59,6 +59,18 @@ Public Class DatenbankTests
         Assert.Equal({"Fehler: Diese Flugdaten wurden bereits In der Datenbank aufgenommen!" & vbNewLine & "Doppelte Einträge sind nicht zulässig."}, Meldungen)
         Assert.Equal(1, Gespeichert().Count)
         Assert.Equal("Kein Flugort angegeben", Gespeichert()(0).FlugOrt)
+
+        ' A later log with fewer satellites keeps its own maximum. A flight of 400 ft fits maxHoehe, and
+        ' with MAPpfad empty in AlbeTor.Ini its picture goes into the program's folder.
+        Speichere(5)
+        Assert.Equal("8", Gespeichert().FindByFlugkennung("201802030811115").maxSats)
+        IO.File.WriteAllText(sAppPath & "\AlbeTor.Ini", "Sprache=True" & vbCrLf & "MAPpfad=" & vbCrLf)
+        AufUI(Sub() LoadIni())
+        Assert.Equal({"Neuer Datensatz: Neuer Datensatz und MAP-Bild erfolgreich gespeichert!"}, Speichere(41))
+        Flug = Gespeichert().FindByFlugkennung("2018020308111141")
+        Assert.Equal("121", Flug.maxHoehe)
+        Assert.Equal(IO.Path.Combine(Application.StartupPath, "2018020308111141.PNG"), Flug.BildPfadName)
+        Assert.True(IO.File.Exists(Flug.BildPfadName))
     End Sub
 
     <Fact>

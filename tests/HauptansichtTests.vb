@@ -75,14 +75,21 @@ Public Class HauptansichtTests
         AufUI(Sub()
                   Haupt.SetRange.PerformClick()
                   Assert.True(Haupt.Button1.Visible)
-                  Haupt.HScrollBar1.Value = 8
+                  Haupt.HScrollBar1.Value = 3
                   Haupt.Button2.PerformClick()
                   Haupt.HScrollBar1.Value = 9
                   Haupt.Button1.PerformClick()
-                  Assert.Equal("8", Haupt.Button1.Text)
+                  Assert.Equal("3", Haupt.Button1.Text)
                   Assert.Equal("9", Haupt.Button2.Text)
-                  Assert.Equal(8, Haupt.HScrollBar1.Value)
+                  Assert.Equal(3, Haupt.HScrollBar1.Value)
+                  ' After a stop at 5 the replay starts again from Button1's record.
+                  Dim Erster As Integer = 0
+                  AddHandler Haupt.HScrollBar1.ValueChanged, Sub() If Erster = 0 Then Erster = Haupt.HScrollBar1.Value
+                  Haupt.HScrollBar1.Value = 5
+                  Haupt.ToolStripButton4.PerformClick()
+                  Erster = 0
                   Haupt.ToolStripButton3.PerformClick()
+                  Assert.Equal(3, Erster)
                   Assert.Equal(9, Haupt.HScrollBar1.Value)
                   Haupt.SetRange.PerformClick()
                   Assert.False(Haupt.Button1.Visible)
@@ -110,6 +117,7 @@ Public Class HauptansichtTests
                   Assert.True(AniStop)
                   RemoveHandler Haupt.HScrollBar1.ValueChanged, Halt
                   Haupt.Turbo0xToolStripMenuItem.PerformClick()
+                  Haupt.ToolStripButton3.PerformClick()
                   Haupt.HScrollBar1.Value = 11
                   Haupt.BeendeFluiganimationToolStripMenuItem.PerformClick()
                   Haupt.ToolStripButton3.PerformClick()
@@ -117,8 +125,8 @@ Public Class HauptansichtTests
                   Haupt.Analyse1xToolStripMenuItem.PerformClick()
                   Assert.True(Haupt.SetRange.Enabled)
               End Sub)
-        ' 1x from record 2 pauses at 5, 2x goes on to the stop at 9, 30x from 11 starts again at 1.
-        Assert.Equal({3, 4, 5, 7, 9, 11, 1}, Gesehen)
+        ' 1x from record 2 pauses at 5, 2x goes on to the stop at 9; after each stop 30x starts again at 1.
+        Assert.Equal({3, 4, 5, 7, 9, 1, 11, 1}, Gesehen)
     End Sub
 
     <Fact>
@@ -150,6 +158,10 @@ Public Class HauptansichtTests
         Dim Gpx As String = IO.File.ReadAllText(IO.Path.Combine(Ordner, "2018020308111112.gpx"))
         Assert.Contains("<trkpt lat='48.012' lon='11.012'>", Gpx)
         Assert.Contains("<speed>3.22</speed>", Gpx)
+        ' A second log gets a GPX file of its own.
+        LadeLog(SchreibeLog(9))
+        MitDialogen(Sub() Haupt.FlugdatenInGPXKonvertierenToolStripMenuItem.PerformClick(), "OK")
+        Assert.Contains("<trkpt lat='48.009' lon='11.009'>", IO.File.ReadAllText(IO.Path.Combine(Ordner, "201802030811119.gpx")))
     End Sub
 
     <Fact>

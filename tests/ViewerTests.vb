@@ -43,6 +43,12 @@ Public Class ViewerTests
                                         Assert.Equal("201802030811119", V.FlugkennungTextBox.Text)
                                         IO.File.Delete(MAPpfad & "201802030811119.PNG")
                                         V.Button3.PerformClick()
+                                        ' A search with a later row selected, and one that finds nothing.
+                                        V.ToolStripTextBox1.Text = "11112"
+                                        Assert.Equal(1, V.EvvedexDataGridView.RowCount)
+                                        Assert.Equal("2018020308111112", V.FlugkennungTextBox.Text)
+                                        V.ToolStripTextBox1.Text = "kein Flug"
+                                        Assert.Equal("", V.FlugkennungTextBox.Text)
                                         V.Button5.PerformClick()
                                     End Sub, Speichern, "OK")
         Assert.Equal({"Fehler: Das Kartenbild konnte nicht geladen werden:" & vbNewLine & MAPpfad & "201802030811119.PNG"}, Meldungen.Skip(1))
@@ -82,7 +88,10 @@ Public Class ViewerTests
                       Dim V = My.MyProject.Forms.Viewer
                       Assert.True(V.Button6.Visible)
                       V.ToolStripTextBox1.Text = "0811119"
+                      ' As after a log with more satellites: the stored flight brings its own maximum.
+                      db_maxSats = "99"
                       V.Button6.PerformClick()
+                      Assert.Equal("11", db_maxSats)
                       Assert.True(V.IsDisposed)
                       Assert.Equal("201802030811119", Haupt.DB_Kennzahl.Text)
                       Assert.Equal(9, AnzahlDatensaetze)
