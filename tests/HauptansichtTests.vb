@@ -84,11 +84,12 @@ Public Class HauptansichtTests
                   Assert.Equal(3, Haupt.HScrollBar1.Value)
                   ' After a stop at 5 the replay starts again from Button1's record.
                   Dim Erster As Integer = 0
-                  AddHandler Haupt.HScrollBar1.ValueChanged, Sub() If Erster = 0 Then Erster = Haupt.HScrollBar1.Value
+                  Dim Merke As EventHandler = Sub() If Erster = 0 Then Erster = Haupt.HScrollBar1.Value
                   Haupt.HScrollBar1.Value = 5
                   Haupt.ToolStripButton4.PerformClick()
-                  Erster = 0
+                  AddHandler Haupt.HScrollBar1.ValueChanged, Merke
                   Haupt.ToolStripButton3.PerformClick()
+                  RemoveHandler Haupt.HScrollBar1.ValueChanged, Merke
                   Assert.Equal(3, Erster)
                   Assert.Equal(9, Haupt.HScrollBar1.Value)
                   Haupt.SetRange.PerformClick()
