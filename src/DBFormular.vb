@@ -150,13 +150,13 @@ Public Class DBFormular
             If German Then
                 '   neuen datensatz gefunden Bild speichern
                 Try
-                    ' If no map was fetched, Image is Nothing and the empty Catch skips the status
-                    ' text and the message. The row stays stored.
+                    ' If no map was fetched, Image is Nothing and the Catch shows the error instead of
+                    ' the status text and the message. The row stays stored.
                     PictureBox1.Image.Save(MAPpfad & TextBox4.Text & ".PNG", System.Drawing.Imaging.ImageFormat.Png)
                     Haubtansicht.ViewDS.Text = "vorhanden in DB"
                     MessageBox.Show("Neuer Datensatz und MAP-Bild erfolgreich gespeichert!", "Neuer Datensatz", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Catch
-
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
             Else
@@ -165,8 +165,8 @@ Public Class DBFormular
                     PictureBox1.Image.Save(MAPpfad & TextBox4.Text & ".PNG", System.Drawing.Imaging.ImageFormat.Png)
                     Haubtansicht.ViewDS.Text = "available in DB"
                     MessageBox.Show("New data Set And MAP image successfully saved!", "New record", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Catch
-
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
             End If
@@ -327,6 +327,7 @@ Public Class DBFormular
         BigMap.DrawToBitmap(bm, New Rectangle(0, 0, BigMap.Width, BigMap.Height))
 
 
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bm
     End Sub
 

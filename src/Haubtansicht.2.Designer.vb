@@ -1306,8 +1306,8 @@ Partial Class Haubtansicht
         '
         'NormalToolStripMenuItem
         '
-        Me.NormalToolStripMenuItem.Checked = true
-        Me.NormalToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.NormalToolStripMenuItem.Checked = false
+        Me.NormalToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Unchecked
         Me.NormalToolStripMenuItem.Name = "NormalToolStripMenuItem"
         Me.NormalToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.NormalToolStripMenuItem.Text = "Schnell          2x"
@@ -1814,7 +1814,7 @@ Partial Class Haubtansicht
         Me.DiagrammLuftdruckToolStripMenuItem.Enabled = false
         Me.DiagrammLuftdruckToolStripMenuItem.Image = My.Resources.Resources.Druckdiagramm
         Me.DiagrammLuftdruckToolStripMenuItem.Name = "DiagrammLuftdruckToolStripMenuItem"
-        Me.DiagrammLuftdruckToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.L),System.Windows.Forms.Keys)
+        Me.DiagrammLuftdruckToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.B),System.Windows.Forms.Keys)
         Me.DiagrammLuftdruckToolStripMenuItem.Size = New System.Drawing.Size(264, 22)
         Me.DiagrammLuftdruckToolStripMenuItem.Text = "Diagramm Luftdruck"
         '

@@ -294,6 +294,7 @@ Partial Public Class Haubtansicht
         Dim Altitu As String
 
         SatzArray = Split(LogZeilen(1), ",")
+        If UBound(SatzArray) < 3 Then ReDim Preserve SatzArray(3)
         Lat = SatzArray(0)
         lon = SatzArray(1)
         If German = True Then
@@ -356,8 +357,10 @@ Partial Public Class Haubtansicht
             ProgressBar1.Update()
 
             ' Records run from index 1 to AnzahlDatensaetze. Field 0 is latitude, field 1
-            ' longitude and field 3 altitude. A row with fewer than four fields throws here.
+            ' longitude and field 3 altitude. A row with fewer than four fields is padded with
+            ' empty fields, so the check below leaves it out.
             SatzArray = Split(LogZeilen(i), ",")
+            If UBound(SatzArray) < 3 Then ReDim Preserve SatzArray(3)
             Lat = SatzArray(0)
             lon = SatzArray(1)
             If German = True Then
@@ -476,6 +479,7 @@ Partial Public Class Haubtansicht
             ProgressBar1.Update()
 
             SatzArray = Split(LogZeilen(i), ",")
+            If UBound(SatzArray) < 13 Then ReDim Preserve SatzArray(13)
             Lat = SatzArray(0)
             lon = SatzArray(1)
 
@@ -517,8 +521,8 @@ Partial Public Class Haubtansicht
                 End If
                 Lines = Lines & vbCrLf
 
-                ' Field 13 holds the satellite count, so every row with coordinates needs at least
-                ' 14 comma-separated fields or the index throws.
+                ' Field 13 holds the satellite count; a shorter row was padded above, so its count is
+                ' empty.
                 AnzahlSatelliten = SatzArray(13)
                 Lines = Lines & "<sat>" & AnzahlSatelliten & "</sat>"
                 Lines = Lines & vbCrLf

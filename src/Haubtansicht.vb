@@ -142,9 +142,9 @@ Partial Public Class Haubtansicht
                 End If
                 Me.Update()
                 With BigMap.GMap1
-                    ' The map moves only when both coordinates are above zero. A zero or negative
-                    ' value leaves the map at its previous position.
-                    If Val(txt_Longitude.Text) > 0 And Val(txt_Latitude.Text) > 0 Then
+                    ' The map moves only when both coordinates are non-zero. A zero value leaves the
+                    ' map at its previous position.
+                    If Val(txt_Longitude.Text) <> 0 And Val(txt_Latitude.Text) <> 0 Then
                         .Position = New PointLatLng(Val(txt_Latitude.Text), Val(txt_Longitude.Text))
                         .ShowCenter = False
 
@@ -283,7 +283,7 @@ Partial Public Class Haubtansicht
             For cnt As Long = 1 To AnzahlDatensaetze - 1
                 akt_Satz = sLines(cnt)
                 SatzArray = Split(akt_Satz, ",")
-                If Not txt_Latitude.Text Is "" Then
+                If Not SatzArray(0) = "" Then
                     HScrollBar1.Value = cnt
                     HScrollBar1.Update()
                     Exit For
@@ -352,19 +352,21 @@ Partial Public Class Haubtansicht
                 dbhDatabase.Open()
                 dbhSQL.CommandText = "SELECT * FROM Evvedex WHERE Flugkennung=?"
                 dbhSQL.Parameters.AddWithValue("@Flugkennung", db_Kennung)
+                db_IstVorhanden = dbhSQL.ExecuteScalar() IsNot Nothing
+                dbhDatabase.Close()
             End If
 
             ' The flag is cleared again whether or not the existence check ran.
             db_VisibleFlag = False
             ' Setting 1 and then 2 always changes the value, so ValueChanged fires and refreshes
             ' the fields after HoleWerteDesLetztenDatensatz has replaced SatzArray with the last
-            ' record. This needs HScrollBar1.Maximum of at least 2, that is UBound(sLines) of at
-            ' least 4.
+            ' record. With a Maximum of 1 the value stays at 1, the record that
+            ' HoleWerteDesLetztenDatensatz has just read.
             HScrollBar1.Value = 1
             ToolStripButton18.Enabled = True
             Cursor = Cursors.Default
             HoleWerteDesLetztenDatensatz()
-            HScrollBar1.Value = 2
+            HScrollBar1.Value = Math.Min(2, HScrollBar1.Maximum)
 
         Else
             If German Then
@@ -553,10 +555,10 @@ Partial Public Class Haubtansicht
         If AnzahlDatensaetze > 1 Then
         Else
             If German Then
-                MsgBox("Es wurde noch keine Logdatei geladen!", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Funktionsaufruf fehlgeschlagen")
+                MsgBox("Es wurde noch keine Logdatei geladen!", MsgBoxStyle.Information, "Funktionsaufruf fehlgeschlagen")
 
             Else
-                MsgBox("No log file has been loaded yet!", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Function call failed")
+                MsgBox("No log file has been loaded yet!", MsgBoxStyle.Information, "Function call failed")
 
             End If
         End If

@@ -4,9 +4,9 @@ Imports System.IO
 Module Module3
 
     ''' <summary>
-    ''' Fetches the published version text and compares it with this assembly's version. On a
-    ''' difference, it shows the optional description and offers to open the download link in the
-    ''' browser.
+    ''' Fetches the published version text and compares it with this assembly's version. When one
+    ''' came and differs, it shows the optional description and offers to open the download link in
+    ''' the browser.
     ''' </summary>
     Sub UpdateCheck()
         Dim myWebClient As New WebClient()
@@ -23,7 +23,7 @@ Module Module3
 
         If sn = My.Application.Info.Version.ToString Then
             MessageBox.Show("Es liegt kein neues Update vor." + (vbCrLf + ("Sie besitzen bereits die neuste Version!" + vbCrLf)), "EvveDex Viewer UpdateCheck", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ElseIf sn <> My.Application.Info.Version.ToString Then
+        ElseIf sn <> "" And sn <> My.Application.Info.Version.ToString Then
             Try
                 ' The description text is optional: if its download fails, sn2 stays empty and the
                 ' prompt is shown without it.
@@ -66,11 +66,12 @@ Module Module3
             Settings.ShowDialog()
         End If
 
+        Dim aStreamReader As StreamReader = Nothing
         Try
             ' FileMode.Open throws if the file is still missing after the first-start dialogs. The
             ' empty Catch then leaves every setting at the value it already had.
             Dim IniFileStream As New FileStream(sAppPath + "\AlbeTor.Ini", FileMode.Open)
-            Dim aStreamReader As New StreamReader(IniFileStream)
+            aStreamReader = New StreamReader(IniFileStream)
             Dim a_Searchstring As String = ""
             ' Peek returns -1 at the end of the stream, which ends the loop.
             While aStreamReader.Peek <> -1       'die IniDatei bis zum Ende lesen
@@ -83,7 +84,7 @@ Module Module3
                 ' matching branch wins, and lines with no known key are ignored. Keys read through
                 ' Val give 0 for non-numeric text. Sprache goes through CBool, which accepts TRUE,
                 ' FALSE or a number and throws on anything else; the Catch below then ends the
-                ' read, and later lines stay unread.
+                ' read, later lines stay unread, and Finally closes the file.
                 If InStr(a_Searchstring, UCase("LogPfad=")) <> 0 Then
                     Logpfad = Right(a_Searchstring, Len(a_Searchstring) - Len("LogPfad="))
                     ' An empty path value falls back to the program folder; the two other path
@@ -132,7 +133,7 @@ Module Module3
 
         Catch ex As Exception
         Finally
-
+            If aStreamReader IsNot Nothing Then aStreamReader.Close()
         End Try
 
     End Sub
@@ -924,7 +925,7 @@ Module Module3
                 For i = 1 To AnzahlDatensaetze - 1 '<> Schleife mit Anzahl Datensätze
                     akt_Satz = sLines(i)
                     SatzArray = Split(akt_Satz, ",")
-                    If .txt_Latitude.Text IsNot "" Then
+                    If Not SatzArray(0) = "" Then
                         .HScrollBar1.Value = i
                         .HScrollBar1.Update()
                         Exit For
@@ -1027,6 +1028,8 @@ Module Module3
                     ' OLE DB binds ? placeholders by position, not by name, so parameters must be
                     ' added in the order the placeholders appear.
                     DBCmd.Parameters.AddWithValue("Flugkennung", db_Kennung)
+                    db_IstVorhanden = DBCmd.ExecuteScalar() IsNot Nothing
+                    DBConn.Close()
                 End If
 
 
@@ -1069,8 +1072,8 @@ Module Module3
                 End Try
 
                 ' Setting Value outside Minimum..Maximum throws ArgumentOutOfRangeException, so
-                ' this needs Maximum of at least 2, i.e. AnzahlDatensaetze of 3 or more.
-                .HScrollBar1.Value = 2 ' erst bei 1? oder 2
+                ' a Maximum of 1 (AnzahlDatensaetze of 2) keeps the value at 1.
+                .HScrollBar1.Value = Math.Min(2, .HScrollBar1.Maximum) ' erst bei 1? oder 2
 
             Else
                 ' Rejected input: every action that needs flight data is disabled, so none can run

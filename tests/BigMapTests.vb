@@ -52,6 +52,11 @@ Public Class BigMapTests
                   Assert.Same(Fenster, Karte)
                   Assert.True(Fenster.Visible)
               End Sub)
+        ' A flight west of Greenwich moves the map as well.
+        Dim West As String = SchreibeLog(12)
+        IO.File.WriteAllText(West, IO.File.ReadAllText(West).Replace(",11.", ",-11."))
+        LadeLog(West)
+        AufUI(Sub() Assert.Equal(New PointLatLng(48.002, -11.002), Karte.GMap1.Position))
     End Sub
 
     <Fact>

@@ -17,6 +17,12 @@ Public Class DatenbankTests
         Return Tabelle
     End Function
 
+    ''' <summary>How many files this process holds open on the database, as /proc lists them.</summary>
+    Public Shared Function OffeneDatenbanken() As Integer
+        Dim Suche As New ProcessStartInfo("find", "/proc/" & Process.GetCurrentProcess().Id & "/fd -lname *AlbeTor.accdb") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Return Process.Start(Suche).StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+    End Function
+
     ''' <summary>Loads a log of Anzahl records and stores it through DBFormular, map picture included.</summary>
     Public Shared Function Speichere(Anzahl As Integer) As List(Of String)
         Dim Pfad As String = SchreibeLog(Anzahl)
@@ -90,7 +96,9 @@ Public Class DatenbankTests
         Finally
             AufUI(Sub() SetzeGerman())
         End Try
-        ' AE-Nr holds 30 characters. No map was fetched, so the stored row brings no message.
+        ' AE-Nr holds 30 characters. No map was fetched, so the stored row brings the picture's error.
+        Assert.StartsWith(": Object reference not set", Meldungen(1))
+        Meldungen.RemoveAt(1)
         Assert.Equal({": Das Feld ist zu klein für die Datenmenge, die Sie hinzufügen wollten.",
                       "Error: These flight data have already been added To the database!" & vbNewLine & "Duplicate entries are Not allowed."}, Meldungen)
         Dim Flug = Gespeichert().Single()

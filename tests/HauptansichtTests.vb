@@ -24,6 +24,13 @@ Public Class HauptansichtTests
                   Assert.True(Haupt.Chk_vertraulich.Enabled)
               End Sub)
         Assert.Empty(Meldungen.Skip(1))
+        ' Two records leave one in the scroll range, and the load shows it.
+        Assert.Empty(LadeLog(SchreibeLog(2)).Skip(1))
+        AufUI(Sub()
+                  Assert.Equal(1, Haupt.HScrollBar1.Value)
+                  Assert.Equal("201802030811112", Haupt.DB_Kennzahl.Text)
+                  Assert.Equal("48.001", Haupt.txt_Latitude.Text)
+              End Sub)
     End Sub
 
     <Fact>

@@ -92,6 +92,7 @@ Public Class ViewerTests
                       db_maxSats = "99"
                       V.Button6.PerformClick()
                       Assert.Equal("11", db_maxSats)
+                      Assert.Equal(0, DatenbankTests.OffeneDatenbanken())
                       Assert.True(V.IsDisposed)
                       Assert.Equal("201802030811119", Haupt.DB_Kennzahl.Text)
                       Assert.Equal(9, AnzahlDatensaetze)
@@ -100,6 +101,15 @@ Public Class ViewerTests
                   Finally
                       var_PruefenDB = False
                   End Try
+              End Sub)
+        ' A stored flight of two records loads as well.
+        DatenbankTests.Speichere(2)
+        AufUI(Sub()
+                  Haupt.FlugdatenAusDBLadenToolStripMenuItem.PerformClick()
+                  My.MyProject.Forms.Viewer.ToolStripTextBox1.Text = "0811112"
+                  My.MyProject.Forms.Viewer.Button6.PerformClick()
+                  Assert.Equal(2, AnzahlDatensaetze)
+                  Assert.Equal("48.001", Haupt.txt_Latitude.Text)
               End Sub)
     End Sub
 
@@ -112,6 +122,7 @@ Public Class ViewerTests
             LadeLog(SchreibeLog(12))
             AufUI(Sub()
                       Assert.Equal("vorhanden in DB", Haupt.ViewDS.Text)
+                      Assert.Equal(0, DatenbankTests.OffeneDatenbanken())
                       ' The language switch tells the status from the check's result.
                       SetzeEnglisch()
                       Assert.Equal("exist in database", Haupt.ViewDS.Text)

@@ -23,8 +23,9 @@ Namespace Global.System.Data.OleDb
             Sqlite = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Datei)
             Sqlite.Open()
             If Schema IsNot Nothing Then
-                Dim Befehl As New Mono.Data.Sqlite.SqliteCommand(Schema, Sqlite)
-                Befehl.ExecuteNonQuery()
+                Using Befehl As New Mono.Data.Sqlite.SqliteCommand(Schema, Sqlite)
+                    Befehl.ExecuteNonQuery()
+                End Using
             End If
         End Sub
 
@@ -41,10 +42,18 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteNonQuery() As Integer
             Try
-                Return SqliteBefehl().ExecuteNonQuery()
+                Using Befehl = SqliteBefehl()
+                    Return Befehl.ExecuteNonQuery()
+                End Using
             Catch ex As Mono.Data.Sqlite.SqliteException
                 Throw New OleDbException(ex)
             End Try
+        End Function
+
+        Public Function ExecuteScalar() As Object
+            Using Befehl = SqliteBefehl()
+                Return Befehl.ExecuteScalar()
+            End Using
         End Function
 
         ' The ? placeholders take the parameters by position, whatever their names.
@@ -88,7 +97,9 @@ Namespace Global.System.Data.OleDb
             Dim WarZu As Boolean = Verbindung.Sqlite Is Nothing OrElse Verbindung.Sqlite.State <> ConnectionState.Open
             If WarZu Then Verbindung.Open()
             Try
-                Return New Mono.Data.Sqlite.SqliteDataAdapter(SelectCommand.SqliteBefehl()).Fill(dataTable)
+                Using Befehl = SelectCommand.SqliteBefehl()
+                    Return New Mono.Data.Sqlite.SqliteDataAdapter(Befehl).Fill(dataTable)
+                End Using
             Catch ex As Mono.Data.Sqlite.SqliteException
                 Throw New OleDbException(ex)
             Finally
