@@ -1,4 +1,0 @@
-Partial Class Haubtansicht
-    Inherits System.Windows.Forms.Form
-
-End Class
