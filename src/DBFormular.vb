@@ -76,14 +76,14 @@ Public Class DBFormular
 
         Dim Anz As Int32
         Dim RowSource As Integer
-        Dim ConStr As String = Path.Combine(Application.StartupPath, "AlbeTor.accdb")
+        Dim dbfilename As String = Path.Combine(Application.StartupPath, "AlbeTor.accdb")
         Dim Fl_DB_Connection As New OleDbConnection
         Dim Fl_DB_Command As New OleDbCommand
 
 
         Try
             ' Öffnen der Datenbank und Einfügen des Datensatzes in die Datenbank
-            Fl_DB_Connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" & ConStr & ";"
+            Fl_DB_Connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" & dbfilename & ";"
 
             Fl_DB_Command.Connection = Fl_DB_Connection
             Fl_DB_Command.CommandText = "SELECT * FROM Evvedex;"

@@ -72,7 +72,7 @@ Public Class GeschwSS
 
     End Sub
 
-    Private Sub MotorVL_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub GeschwSS_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
     End Sub
 

@@ -12,7 +12,7 @@ Partial Class Haubtansicht
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator()
         Me.WerkzeugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FlugdatenInKLMKonvertierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FlugdatenInKMLKonvertierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FlugdatenInGPXKonvertierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripSeparator()
@@ -24,7 +24,7 @@ Partial Class Haubtansicht
         Me.Analyse1xToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Schnell2xToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Schneller5xToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Turbo0xToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Turbo30xToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KartenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FensterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FensterToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -121,8 +121,8 @@ Partial Class Haubtansicht
         Me.SetRange = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.AnalyseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NormalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LangsamToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SchnellToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SchnellerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TurboToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton()
@@ -213,16 +213,16 @@ Partial Class Haubtansicht
         '
         'WerkzeugToolStripMenuItem
         '
-        Me.WerkzeugToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FlugdatenInKLMKonvertierenToolStripMenuItem, Me.FlugdatenInGPXKonvertierenToolStripMenuItem, Me.ToolStripMenuItem6, Me.FlugdatenAufnehmenToolStripMenuItem, Me.ManuelleDatenEinpflegenToolStripMenuItem, Me.ToolStripMenuItem12, Me.DatenbankKomprimierenToolStripMenuItem1, Me.DatenbankReparierenToolStripMenuItem})
+        Me.WerkzeugToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FlugdatenInKMLKonvertierenToolStripMenuItem, Me.FlugdatenInGPXKonvertierenToolStripMenuItem, Me.ToolStripMenuItem6, Me.FlugdatenAufnehmenToolStripMenuItem, Me.ManuelleDatenEinpflegenToolStripMenuItem, Me.ToolStripMenuItem12, Me.DatenbankKomprimierenToolStripMenuItem1, Me.DatenbankReparierenToolStripMenuItem})
         Me.WerkzeugToolStripMenuItem.Name = "WerkzeugToolStripMenuItem"
         Me.WerkzeugToolStripMenuItem.Size = New System.Drawing.Size(77, 20)
         Me.WerkzeugToolStripMenuItem.Text = "&Werkzeuge"
         '
-        'FlugdatenInKLMKonvertierenToolStripMenuItem
+        'FlugdatenInKMLKonvertierenToolStripMenuItem
         '
-        Me.FlugdatenInKLMKonvertierenToolStripMenuItem.Name = "FlugdatenInKLMKonvertierenToolStripMenuItem"
-        Me.FlugdatenInKLMKonvertierenToolStripMenuItem.Size = New System.Drawing.Size(279, 22)
-        Me.FlugdatenInKLMKonvertierenToolStripMenuItem.Text = "Flugdaten in &KLM konvertieren"
+        Me.FlugdatenInKMLKonvertierenToolStripMenuItem.Name = "FlugdatenInKMLKonvertierenToolStripMenuItem"
+        Me.FlugdatenInKMLKonvertierenToolStripMenuItem.Size = New System.Drawing.Size(279, 22)
+        Me.FlugdatenInKMLKonvertierenToolStripMenuItem.Text = "Flugdaten in &KLM konvertieren"
         '
         'FlugdatenInGPXKonvertierenToolStripMenuItem
         '
@@ -270,7 +270,7 @@ Partial Class Haubtansicht
         '
         'AnimationsgeschwindigkeitToolStripMenuItem
         '
-        Me.AnimationsgeschwindigkeitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Analyse1xToolStripMenuItem, Me.Schnell2xToolStripMenuItem, Me.Schneller5xToolStripMenuItem, Me.Turbo0xToolStripMenuItem})
+        Me.AnimationsgeschwindigkeitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Analyse1xToolStripMenuItem, Me.Schnell2xToolStripMenuItem, Me.Schneller5xToolStripMenuItem, Me.Turbo30xToolStripMenuItem})
         Me.AnimationsgeschwindigkeitToolStripMenuItem.Name = "AnimationsgeschwindigkeitToolStripMenuItem"
         Me.AnimationsgeschwindigkeitToolStripMenuItem.Size = New System.Drawing.Size(221, 22)
         Me.AnimationsgeschwindigkeitToolStripMenuItem.Text = "Animationsgeschwindigkeit"
@@ -293,11 +293,11 @@ Partial Class Haubtansicht
         Me.Schneller5xToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
         Me.Schneller5xToolStripMenuItem.Text = "Schneller      5x"
         '
-        'Turbo0xToolStripMenuItem
+        'Turbo30xToolStripMenuItem
         '
-        Me.Turbo0xToolStripMenuItem.Name = "Turbo0xToolStripMenuItem"
-        Me.Turbo0xToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
-        Me.Turbo0xToolStripMenuItem.Text = "Turbo         30x"
+        Me.Turbo30xToolStripMenuItem.Name = "Turbo30xToolStripMenuItem"
+        Me.Turbo30xToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
+        Me.Turbo30xToolStripMenuItem.Text = "Turbo         30x"
         '
         'KartenToolStripMenuItem
         '
@@ -1290,7 +1290,7 @@ Partial Class Haubtansicht
         'ToolStripDropDownButton1
         '
         Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AnalyseToolStripMenuItem, Me.NormalToolStripMenuItem, Me.LangsamToolStripMenuItem, Me.TurboToolStripMenuItem})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AnalyseToolStripMenuItem, Me.SchnellToolStripMenuItem, Me.SchnellerToolStripMenuItem, Me.TurboToolStripMenuItem})
         Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"),System.Drawing.Image)
         Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
@@ -1304,19 +1304,19 @@ Partial Class Haubtansicht
         Me.AnalyseToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.AnalyseToolStripMenuItem.Text = "Standart       1x"
         '
-        'NormalToolStripMenuItem
+        'SchnellToolStripMenuItem
         '
-        Me.NormalToolStripMenuItem.Checked = false
-        Me.NormalToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Unchecked
-        Me.NormalToolStripMenuItem.Name = "NormalToolStripMenuItem"
-        Me.NormalToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.NormalToolStripMenuItem.Text = "Schnell          2x"
+        Me.SchnellToolStripMenuItem.Checked = false
+        Me.SchnellToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Unchecked
+        Me.SchnellToolStripMenuItem.Name = "SchnellToolStripMenuItem"
+        Me.SchnellToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.SchnellToolStripMenuItem.Text = "Schnell          2x"
         '
-        'LangsamToolStripMenuItem
+        'SchnellerToolStripMenuItem
         '
-        Me.LangsamToolStripMenuItem.Name = "LangsamToolStripMenuItem"
-        Me.LangsamToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.LangsamToolStripMenuItem.Text = "Schneller       5x"
+        Me.SchnellerToolStripMenuItem.Name = "SchnellerToolStripMenuItem"
+        Me.SchnellerToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.SchnellerToolStripMenuItem.Text = "Schneller       5x"
         '
         'TurboToolStripMenuItem
         '

@@ -34,7 +34,7 @@ Partial Public Class Haubtansicht
         Process.Start("https://www.maker-site.example/kontakte.php")
     End Sub
 
-    Private Sub NormalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NormalToolStripMenuItem.Click
+    Private Sub SchnellToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SchnellToolStripMenuItem.Click
         ' var_Step is the replay step. The toolstrip entries and the menu entries set the same
         ' values 1, 2, 5 and 30.
         var_Step = 2
@@ -45,7 +45,7 @@ Partial Public Class Haubtansicht
         End If
     End Sub
 
-    Private Sub LangsamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LangsamToolStripMenuItem.Click
+    Private Sub SchnellerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SchnellerToolStripMenuItem.Click
         var_Step = 5
         If German = True Then
             Geschw.Text = "Schnell 5x"
@@ -230,7 +230,7 @@ Partial Public Class Haubtansicht
         End If
     End Sub
 
-    Private Sub Turbo0xToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Turbo0xToolStripMenuItem.Click
+    Private Sub Turbo30xToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Turbo30xToolStripMenuItem.Click
         var_Step = 30
         If German = True Then
             Geschw.Text = "Turbo 30x"
@@ -252,7 +252,7 @@ Partial Public Class Haubtansicht
 
 #Region "   Export KML / GPX  "
 
-    Private Sub FlugdatenInKLMKonvertierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FlugdatenInKLMKonvertierenToolStripMenuItem.Click
+    Private Sub FlugdatenInKMLKonvertierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FlugdatenInKMLKonvertierenToolStripMenuItem.Click
 
 
         ' With no records there is nothing to export.

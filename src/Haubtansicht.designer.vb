@@ -53,7 +53,7 @@ Partial Class Haubtansicht
     Friend WithEvents WerkzeugToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FensterToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents StatusStrip1 As StatusStrip
-    Friend WithEvents FlugdatenInKLMKonvertierenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FlugdatenInKMLKonvertierenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FlugdatenInGPXKonvertierenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AnalysierenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
@@ -64,8 +64,8 @@ Partial Class Haubtansicht
     Friend WithEvents ToolStripButton2 As ToolStripButton
     Friend WithEvents ToolStripButton3 As ToolStripButton
     Friend WithEvents ToolStripDropDownButton1 As ToolStripDropDownButton
-    Friend WithEvents NormalToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents LangsamToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SchnellToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SchnellerToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents TurboToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
     Friend WithEvents ToolStripButton4 As ToolStripButton
@@ -137,7 +137,7 @@ Partial Class Haubtansicht
     Friend WithEvents Analyse1xToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Schnell2xToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Schneller5xToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents Turbo0xToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Turbo30xToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FlugdatenAufnehmenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem12 As ToolStripSeparator
     Friend WithEvents Button1 As Button

@@ -237,7 +237,7 @@ Partial Public Class Haubtansicht
             Try
                 sLines = Nothing
                 ReDim sLines(CLng(AnzahlDatensaetze))
-                sLines = GetTxTLines2(LogDateiBehälter)
+                sLines = GetTxTLines(LogDateiBehälter)
             Catch
             End Try
             '
@@ -521,11 +521,11 @@ Partial Public Class Haubtansicht
     ''' <summary>
     ''' This runs on every record change and mirrors the value to the map window's label.
     ''' </summary>
-    Private Sub Lab_Longitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Longitude.TextChanged
+    Private Sub txt_Longitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Longitude.TextChanged
         BigMap.Label222.Text = txt_Longitude.Text
         'Die Änderung der "Longitude" Texboxt der Haubtansicht wird hier weitergeleitet.
     End Sub
-    Private Sub Lab_Latitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Latitude.TextChanged
+    Private Sub txt_Latitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Latitude.TextChanged
         BigMap.Label221.Text = txt_Latitude.Text
         'Die Änderung der "Latitude" Texboxt der Haubtansicht wird hier weitergeleitet.
     End Sub
@@ -564,7 +564,7 @@ Partial Public Class Haubtansicht
         End If
 
     End Sub
-    Private Sub Lab_baroAltitude_TextChanged(sender As Object, e As EventArgs) Handles txt_time.TextChanged
+    Private Sub txt_time_TextChanged(sender As Object, e As EventArgs) Handles txt_time.TextChanged
         ' This reads SatzArray directly, so it shows the time of whichever record was split last.
         BigMap.Label8.Text = SecToTime(CLng(Val(SatzArray(10)) / 1000), 0, 0, 0)
         'Die Änderung der"Time" Zeit Label (Flugzeit) der Haubtansicht 

@@ -102,7 +102,7 @@ Module Module1
     ''' <summary>
     ''' The lines of the text box that holds the log, row 0 the header.
     ''' </summary>
-    Function GetTxTLines2(ByVal Behaelter As TextBox) As String()
+    Function GetTxTLines(ByVal Behaelter As TextBox) As String()
         Return Split(Replace(Behaelter.Text, vbCrLf, vbLf), vbLf)
     End Function
 

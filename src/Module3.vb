@@ -202,7 +202,7 @@ Module Module3
             .FlugdatenAusDBLadenToolStripMenuItem.Text = "Flugdaten aus DB laden"
             .BeendenToolStripMenuItem.Text = "&Beenden"
             .WerkzeugToolStripMenuItem.Text = "&Werkzeuge"
-            .FlugdatenInKLMKonvertierenToolStripMenuItem.Text = "Flugdaten in &KLM konvertieren"
+            .FlugdatenInKMLKonvertierenToolStripMenuItem.Text = "Flugdaten in &KLM konvertieren"
             .FlugdatenInGPXKonvertierenToolStripMenuItem.Text = "Flugdaten in &GPX konvertieren"
             .FlugdatenAufnehmenToolStripMenuItem.Text = "Flugdaten in Datenbank schreiben"
             .ManuelleDatenEinpflegenToolStripMenuItem.Text = "User-Daten manuell einpflegen"
@@ -216,7 +216,7 @@ Module Module3
             .Analyse1xToolStripMenuItem.Text = "Standart       1x"
             .Schnell2xToolStripMenuItem.Text = "Schnell         2x"
             .Schneller5xToolStripMenuItem.Text = "Schneller      5x"
-            .Turbo0xToolStripMenuItem.Text = "Turbo         30x"
+            .Turbo30xToolStripMenuItem.Text = "Turbo         30x"
             .KartenToolStripMenuItem.Text = "&Karten"
             .BingHybridMapToolStripMenuItem1.Text = "Karte anzeigen"
             .FensterToolStripMenuItem.Text = "&Extras"
@@ -507,7 +507,7 @@ Module Module3
             .FlugdatenAusDBLadenToolStripMenuItem.Text = "Load flight data from DB"
             .BeendenToolStripMenuItem.Text = "&Close"
             .WerkzeugToolStripMenuItem.Text = "&Tools"
-            .FlugdatenInKLMKonvertierenToolStripMenuItem.Text = "Convert flight data to &KLM"
+            .FlugdatenInKMLKonvertierenToolStripMenuItem.Text = "Convert flight data to &KLM"
             .FlugdatenInGPXKonvertierenToolStripMenuItem.Text = "Convert flight data to &GPX"
             .FlugdatenAufnehmenToolStripMenuItem.Text = "Writing flight data to the database"
             .ManuelleDatenEinpflegenToolStripMenuItem.Text = "Enter user data manually"
@@ -521,7 +521,7 @@ Module Module3
             .Analyse1xToolStripMenuItem.Text = "Default        1x"
             .Schnell2xToolStripMenuItem.Text = "Fast            2x"
             .Schneller5xToolStripMenuItem.Text = "Faster          5x"
-            .Turbo0xToolStripMenuItem.Text = "Turbo            30x"
+            .Turbo30xToolStripMenuItem.Text = "Turbo            30x"
             .KartenToolStripMenuItem.Text = "&Maps"
             .BingHybridMapToolStripMenuItem1.Text = "Show map"
             .FensterToolStripMenuItem.Text = "&Extras"
@@ -866,9 +866,9 @@ Module Module3
                 Try
                     sLines = Nothing
                     ReDim sLines(AnzahlDatensaetze) '<> eigentlich anzahl datensätze + 1
-                    ' If GetTxTLines2 throws, the empty Catch leaves sLines as the blank array
+                    ' If GetTxTLines throws, the empty Catch leaves sLines as the blank array
                     ' from the ReDim above, sized by the previous AnzahlDatensaetze.
-                    sLines = GetTxTLines2(.LogDateiBehälter) 'read all Lines from file into array                                            
+                    sLines = GetTxTLines(.LogDateiBehälter) 'read all Lines from file into array                                            
                 Catch
                 End Try
 
@@ -1015,13 +1015,13 @@ Module Module3
 
                 'Datenbankabfrage auf eigene Existenz
                 If CBool(var_PruefenDB) Then
-                    Dim folder As String = System.IO.Path.Combine(Application.StartupPath, "AlbeTor.accdb")
+                    Dim dbfilename As String = System.IO.Path.Combine(Application.StartupPath, "AlbeTor.accdb")
                     Dim DBConn As New System.Data.OleDb.OleDbConnection
                     Dim DBCmd As New System.Data.OleDb.OleDbCommand
 
                     ' The ACE OLE DB provider must be installed in the same bitness as the running
                     ' process; otherwise Open throws, and nothing here catches it.
-                    DBConn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" & folder + ";"
+                    DBConn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" & dbfilename + ";"
                     DBCmd.Connection = DBConn
                     DBConn.Open()
                     DBCmd.CommandText = "SELECT * FROM Evvedex WHERE Flugkennung=?" 'Datensatz holen

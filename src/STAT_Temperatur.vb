@@ -1,6 +1,6 @@
 Public Class STAT_Temperatur
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub STAT_Temperatur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Showing and repainting first lets the window appear while the chart fills.
         Show()
         Update()

@@ -119,12 +119,12 @@ Public Class HauptansichtTests
                   Assert.False(Animation)
                   RemoveHandler Haupt.HScrollBar1.ValueChanged, Pause
                   AddHandler Haupt.HScrollBar1.ValueChanged, Halt
-                  Haupt.NormalToolStripMenuItem.PerformClick()
+                  Haupt.SchnellToolStripMenuItem.PerformClick()
                   Assert.Equal("Schnell 2x", Haupt.Geschw.Text)
                   Haupt.ToolStripButton3.PerformClick()
                   Assert.True(AniStop)
                   RemoveHandler Haupt.HScrollBar1.ValueChanged, Halt
-                  Haupt.Turbo0xToolStripMenuItem.PerformClick()
+                  Haupt.Turbo30xToolStripMenuItem.PerformClick()
                   Haupt.ToolStripButton3.PerformClick()
                   Haupt.HScrollBar1.Value = 11
                   Haupt.BeendeFluiganimationToolStripMenuItem.PerformClick()
@@ -157,7 +157,7 @@ Public Class HauptansichtTests
         IO.Directory.CreateDirectory(Ordner)
         Dim Meldungen = MitDialogen(Sub()
                                         KMLGPXpfad = Ordner
-                                        Haupt.FlugdatenInKLMKonvertierenToolStripMenuItem.PerformClick()
+                                        Haupt.FlugdatenInKMLKonvertierenToolStripMenuItem.PerformClick()
                                         Haupt.FlugdatenInGPXKonvertierenToolStripMenuItem.PerformClick()
                                     End Sub, "OK", "OK")
         Assert.Equal(2, Meldungen.Count)
