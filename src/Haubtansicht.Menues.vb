@@ -275,9 +275,6 @@ Partial Public Class Haubtansicht
         ' Adds a trailing backslash so the file name can be appended directly.
         If Microsoft.VisualBasic.Right(KMLGPXpfad, 1) <> "\" Then KMLGPXpfad = KMLGPXpfad & "\"
 
-        Dim ApPfad As String
-        ApPfad = System.AppDomain.CurrentDomain.BaseDirectory
-
         ' VB's & treats Nothing as an empty string, so appending to Nothing works.
         Dim Lines As String = Nothing
 
@@ -291,19 +288,11 @@ Partial Public Class Haubtansicht
         Dim i As Int32
         Dim Lat As String
         Dim lon As String
-        Dim Altitu As String
 
         SatzArray = Split(LogZeilen(1), ",")
         If UBound(SatzArray) < 3 Then ReDim Preserve SatzArray(3)
         Lat = SatzArray(0)
         lon = SatzArray(1)
-        If German = True Then
-            ' Multiplies by 0.3048, the foot-to-metre factor, with at most two decimals. For
-            ' example, 328 becomes 99.9744, shown as "99.97".
-            Altitu = Format((Val(SatzArray(3)) * 0.3048), "###0.##")
-        Else
-            Altitu = Format(Val(SatzArray(3)), "###0")
-        End If
 
         Lines = Lines & ("<?xml version=" & Chr(34) & "1.0" & Chr(34) & " encoding=" & Chr(34) & "UTF-8" & Chr(34) & "?>")
         Lines = Lines & vbNewLine
@@ -363,11 +352,6 @@ Partial Public Class Haubtansicht
             If UBound(SatzArray) < 3 Then ReDim Preserve SatzArray(3)
             Lat = SatzArray(0)
             lon = SatzArray(1)
-            If German = True Then
-                Altitu = Format((Val(SatzArray(3)) * 0.3048), "###0.##")
-            Else
-                Altitu = Format(Val(SatzArray(3)), "###0")
-            End If
 
             ' Rows with an empty latitude or longitude are left out, so the track skips them
             ' instead of plotting a zero point.
@@ -444,9 +428,6 @@ Partial Public Class Haubtansicht
         ' Adds a trailing backslash so the file name can be appended directly.
         If Microsoft.VisualBasic.Right(KMLGPXpfad, 1) <> "\" Then KMLGPXpfad = KMLGPXpfad & "\"
 
-        Dim ApPfad As String
-        ApPfad = System.AppDomain.CurrentDomain.BaseDirectory
-
         Dim Lines As String = ""
 
         Dim fs As FileStream
@@ -463,7 +444,6 @@ Partial Public Class Haubtansicht
         Dim i As Int32
         Dim Lat As String
         Dim lon As String
-        Dim Altitu As String
         Dim AnzahlSatelliten As String
 
         ProgressBar1.Maximum = AnzahlDatensaetze

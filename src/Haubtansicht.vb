@@ -236,7 +236,7 @@ Partial Public Class Haubtansicht
             ' Logfile wird eingelesen und in das String sLines Array übertragen
             Try
                 sLines = Nothing
-                ReDim sLines(CLng(AnzahlDatensaetze))
+                ReDim sLines(AnzahlDatensaetze)
                 sLines = GetTxTLines(LogDateiBehälter)
             Catch
             End Try
@@ -316,11 +316,10 @@ Partial Public Class Haubtansicht
             LogDatum += Mid(SatzArray(11), 6, 2)
             LogDatum += Mid(SatzArray(11), 9, 2)
             '*******LogKennung erstellen und speichern
-            Dim y As String = LogDatum & Microsoft.VisualBasic.Left(db_LogUhrzeit, 2) & Mid(db_LogUhrzeit, 4, 2) & Microsoft.VisualBasic.Right(db_LogUhrzeit, 2) & Format(AnzahlDatensaetze, "######0")
-            DB_Kennzahl.Text = y
+            DB_Kennzahl.Text = LogDatum & Microsoft.VisualBasic.Left(db_LogUhrzeit, 2) & Mid(db_LogUhrzeit, 4, 2) & Microsoft.VisualBasic.Right(db_LogUhrzeit, 2) & Format(AnzahlDatensaetze, "######0")
             db_Kennung = DB_Kennzahl.Text
             'Prüfung ob Daten Vorhanden sind
-            If UCase(var_Existenzpruefung) = "TRUE" Then
+            If var_PruefenDB Then
                 db_VisibleFlag = True
                 Viewer.WindowState = FormWindowState.Minimized
                 Viewer.Show()

@@ -48,10 +48,10 @@ Public Class LuftDruck
                     XAkZeit_Chart(index) = SecToTime(Val(SatzArray(10)) / 1000) 'dezimal für die sec ignorieren, Systemzeit ist in millisec
 
                     '4. Luftdruck
+                    ' CInt rounds the value, so 101325.6 Pa becomes 101326.
                     DB_ak_Luftdruck(index) = CInt(Val(SatzArray(14))) ' bei pressure in Pascal
 
-                    ' CInt rounds the value, so 101325.6 Pa becomes 101326.
-                    Luftdruckareal.Series(0).Points.AddXY(XAkZeit_Chart(index), CInt(DB_ak_Luftdruck(index)))
+                    Luftdruckareal.Series(0).Points.AddXY(XAkZeit_Chart(index), DB_ak_Luftdruck(index))
 
                 End If
 

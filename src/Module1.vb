@@ -74,13 +74,6 @@ Module Module1
     Public var_Farbe As Integer = 1
     Public var_VorzugsKarteIndex As Integer = 0
 
-    ' The database existence check follows the setting PruefenDB.
-    Public ReadOnly Property var_Existenzpruefung As String
-        Get
-            Return CStr(var_PruefenDB)
-        End Get
-    End Property
-
     ' The temperature limit in the unit of the language shown, as in txt_temperature_TextChanged.
     Public ReadOnly Property var_maxtemp As Double
         Get

@@ -14,7 +14,7 @@ Module Module3
         Dim sn As String = ""
         Dim sn2 As String = ""
         Dim myurl As String = "https://www.updates.example/"
-        Dim isUptodate As Integer = 0
+        Dim Antwort As Integer = 0
 
         Try
             sn = myWebClient.DownloadString(myurl + "VersionsUpdateEvvedex.txt")
@@ -31,10 +31,8 @@ Module Module3
             Catch
             End Try
 
-            ' MsgBox returns a MsgBoxResult. With vbOKCancel, OK is 1 and Cancel is 2, which the
-            ' check below relies on.
-            isUptodate = MsgBox("Es liegt ein neues Update vor!" + vbCrLf + vbCrLf + "Server Version = " + sn + vbCrLf + "Client Version = " + My.Application.Info.Version.ToString + vbCrLf + vbCrLf + sn2 + vbCrLf + vbCrLf + "Neue Version downloaden?", vbInformation + vbOKCancel, "LogAnalyzer UpdateCheck")
-            If isUptodate = 1 Then      ' OK gewählt
+            Antwort = MsgBox("Es liegt ein neues Update vor!" + vbCrLf + vbCrLf + "Server Version = " + sn + vbCrLf + "Client Version = " + My.Application.Info.Version.ToString + vbCrLf + vbCrLf + sn2 + vbCrLf + vbCrLf + "Neue Version downloaden?", vbInformation + vbOKCancel, "LogAnalyzer UpdateCheck")
+            If Antwort = MsgBoxResult.Ok Then      ' OK gewählt
                 Info.Close()
                 Try
                     ' On .NET Framework, Process.Start with a URL goes through the shell, so the
@@ -921,7 +919,6 @@ Module Module3
                 db_LogUhrzeit = db_LogUhrzeit & ":" & Mid(SatzArray(11), 18, 2) 'Log Uhrzeit
 
                 Dim i As Long = 1
-                Dim tmpString As String
                 For i = 1 To AnzahlDatensaetze - 1 '<> Schleife mit Anzahl Datensätze
                     akt_Satz = sLines(i)
                     SatzArray = Split(akt_Satz, ",")
@@ -964,17 +961,15 @@ Module Module3
                 LogDatum = LogDatum + Mid(SatzArray(11), 9, 2)
 
                 ''ENTERING SHORTCUT - KOMBI-INDEX eigentlich schon oben
-                tmpString = LogDatum + Left(db_LogUhrzeit, 2) + Mid(db_LogUhrzeit, 4, 2) + Right(db_LogUhrzeit, 2) + Format(AnzahlDatensaetze, "######0")
                 ' The flight id is yyyyMMdd + HHmmss + the record count without padding; a
                 ' 500-record flight gives 14 digits followed by "500". It is the key for the
                 ' Viewer search and the Flugkennung query, so changing any part alters the id a
                 ' given log produces.
-                .DB_Kennzahl.Text = tmpString
+                .DB_Kennzahl.Text = LogDatum + Left(db_LogUhrzeit, 2) + Mid(db_LogUhrzeit, 4, 2) + Right(db_LogUhrzeit, 2) + Format(AnzahlDatensaetze, "######0")
 
                 db_Kennung = .DB_Kennzahl.Text
 
-                ' Only the text TRUE, in any case, enables the check; any other value skips it.
-                If UCase(var_Existenzpruefung) = "TRUE" Then
+                If var_PruefenDB Then
                     db_VisibleFlag = True
                     Viewer.WindowState = FormWindowState.Minimized
                     Viewer.Show()
@@ -1014,7 +1009,7 @@ Module Module3
 
 
                 'Datenbankabfrage auf eigene Existenz
-                If CBool(var_PruefenDB) Then
+                If var_PruefenDB Then
                     Dim dbfilename As String = System.IO.Path.Combine(Application.StartupPath, "AlbeTor.accdb")
                     Dim DBConn As New System.Data.OleDb.OleDbConnection
                     Dim DBCmd As New System.Data.OleDb.OleDbCommand

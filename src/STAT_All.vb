@@ -21,11 +21,11 @@ Public Class STAT_All
 
             ' Sized one larger than the record count because the loop runs from 1; index 0 stays
             ' unused.
-            ReDim altitude(CInt(AnzahlDatensaetze))     'Feld für Variable
-            ReDim temperature(CInt(AnzahlDatensaetze))     'Feld für Variable
-            ReDim speed(CInt(AnzahlDatensaetze))     'Feld für Variable
-            ReDim numSat(CInt(AnzahlDatensaetze))     'Feld für Variable
-            ReDim oTime(CInt(AnzahlDatensaetze))     'Feld für Variable
+            ReDim altitude(AnzahlDatensaetze)     'Feld für Variable
+            ReDim temperature(AnzahlDatensaetze)     'Feld für Variable
+            ReDim speed(AnzahlDatensaetze)     'Feld für Variable
+            ReDim numSat(AnzahlDatensaetze)     'Feld für Variable
+            ReDim oTime(AnzahlDatensaetze)     'Feld für Variable
 
 
             Allareal.Series(0).Points.Invalidate()   'Diagramm löschen

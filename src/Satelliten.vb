@@ -21,9 +21,9 @@ Public Class Satelliten
             Dim tStunden() As String = Nothing
 
             ' Index 0 stays unused because the loop starts at 1.
-            ReDim iSatelliten(CInt(AnzahlDatensaetze))
-            ReDim iSatellitenMind(CInt(AnzahlDatensaetze))
-            ReDim tStunden(CInt(AnzahlDatensaetze))
+            ReDim iSatelliten(AnzahlDatensaetze)
+            ReDim iSatellitenMind(AnzahlDatensaetze)
+            ReDim tStunden(AnzahlDatensaetze)
 
             'Alle Punkte aus Series löschen
             Me.Sats.Series(0).Points.Invalidate()
@@ -32,7 +32,7 @@ Public Class Satelliten
             Me.Sats.Series(1).Points.Invalidate()
             Me.Sats.Series(1).Points.Clear()
 
-            For i = 1 To CInt(AnzahlDatensaetze)
+            For i = 1 To AnzahlDatensaetze
                 akt_Satz = LogZeilen(i)
                 ' Empty lines add no point to either series, so both lines stay the same length.
                 If Not akt_Satz = "" Then

@@ -21,14 +21,14 @@ Public Class Settings
 
         ' As in BigMap: StandartMap "0" stands for the first map, any other value for the map
         ' VorzugsKarte; an index the list does not hold selects the first.
-        Dim Karte As Integer = If(CStr(var_StandartMap) = "0", 0, CInt(var_VorzugsKarteIndex))
+        Dim Karte As Integer = If(var_StandartMap = "0", 0, var_VorzugsKarteIndex)
         If Karte < 0 Or Karte >= ComboBox1.Items.Count Then Karte = 0
         ComboBox1.SelectedIndex = Karte
 
-        CheckBox1.Checked = CBool(var_HomePoint)
-        CheckBox2.Checked = CBool(var_LandePunkt)
-        CheckBox4.Checked = CBool(var_Speed)
-        CheckBox5.Checked = CBool(var_FlugHoehe)
+        CheckBox1.Checked = var_HomePoint
+        CheckBox2.Checked = var_LandePunkt
+        CheckBox4.Checked = var_Speed
+        CheckBox5.Checked = var_FlugHoehe
 
         Select Case Val(var_Flugsymbole)
             Case 1 : RadioButton4.Checked = True
@@ -36,8 +36,8 @@ Public Class Settings
             Case Else : RadioButton3.Checked = True
         End Select
 
-        CheckBox3.Checked = CBool(var_PruefenDB)
-        CheckBox17.Checked = CBool(var_UpdateCheck)
+        CheckBox3.Checked = var_PruefenDB
+        CheckBox17.Checked = var_UpdateCheck
 
     End Sub
 
@@ -139,19 +139,19 @@ Public Class Settings
             .WriteLine("1mph=" & var_mph)
             .WriteLine("1feet=" & var_feet)
             .WriteLine("1Celsius=" & var_fahr)
-            .WriteLine("StandartMap=" & CStr(var_StandartMap))
-            .WriteLine("HomePointMarker=" & CStr(var_HomePoint))
-            .WriteLine("LandePunktMarker=" & CStr(var_LandePunkt))
-            .WriteLine("SpeedMarker=" & CStr(var_Speed))
-            .WriteLine("FlugHoeheMarker=" & CStr(var_FlugHoehe))
-            .WriteLine("Flugsymbol=" & CStr(var_Flugsymbole))
-            .WriteLine("UpdateCheck=" & CStr(var_UpdateCheck))
-            .WriteLine("PruefenDB=" & CStr(var_PruefenDB))
-            .WriteLine("VFarbeKarte=" & CStr(var_VGFarbIndex))
+            .WriteLine("StandartMap=" & var_StandartMap)
+            .WriteLine("HomePointMarker=" & var_HomePoint)
+            .WriteLine("LandePunktMarker=" & var_LandePunkt)
+            .WriteLine("SpeedMarker=" & var_Speed)
+            .WriteLine("FlugHoeheMarker=" & var_FlugHoehe)
+            .WriteLine("Flugsymbol=" & var_Flugsymbole)
+            .WriteLine("UpdateCheck=" & var_UpdateCheck)
+            .WriteLine("PruefenDB=" & var_PruefenDB)
+            .WriteLine("VFarbeKarte=" & var_VGFarbIndex)
             .WriteLine("Transparent=" & If(var_transparent, "1", "0"))
-            .WriteLine("HFarbeKarte=" & CStr(var_Farbe))
-            .WriteLine("VorzugsKarte=" & CStr(var_VorzugsKarteIndex))
-            .WriteLine("Sprache=" & CStr(German))
+            .WriteLine("HFarbeKarte=" & var_Farbe)
+            .WriteLine("VorzugsKarte=" & var_VorzugsKarteIndex)
+            .WriteLine("Sprache=" & German)
             .Close()
         End With
     End Sub

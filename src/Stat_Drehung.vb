@@ -68,10 +68,10 @@ Public Class Stat_Drehung
 
                     ' These indexes follow the designer's series order: 0 is heading, 1 to 3 are
                     ' the x, y and z axes. Reordering the series there mismatches these lines.
-                    Achsdrehungareal.Series(0).Points.AddXY(XAkZeit_Chart(index), CSng(DB_ak_heading(index)))
-                    Achsdrehungareal.Series(1).Points.AddXY(XAkZeit_Chart(index), CSng(DB_ak_rotationx(index)))
-                    Achsdrehungareal.Series(2).Points.AddXY(XAkZeit_Chart(index), CSng(DB_ak_rotationy(index)))
-                    Achsdrehungareal.Series(3).Points.AddXY(XAkZeit_Chart(index), CSng(DB_ak_rotationz(index)))
+                    Achsdrehungareal.Series(0).Points.AddXY(XAkZeit_Chart(index), DB_ak_heading(index))
+                    Achsdrehungareal.Series(1).Points.AddXY(XAkZeit_Chart(index), DB_ak_rotationx(index))
+                    Achsdrehungareal.Series(2).Points.AddXY(XAkZeit_Chart(index), DB_ak_rotationy(index))
+                    Achsdrehungareal.Series(3).Points.AddXY(XAkZeit_Chart(index), DB_ak_rotationz(index))
 
                 End If
 

@@ -93,7 +93,7 @@ Public Class SettingsTests
                       Haupt.HScrollBar1.Value = 4
                       Assert.Equal(Color.Orange, Haupt.txt_ascent.BackColor)
                       Assert.Equal(Color.Red, Haupt.txt_NumberOfSat.BackColor)
-                      Assert.Equal("True", var_Existenzpruefung)
+                      Assert.True(var_PruefenDB)
                       var_GE_MaxHoehe = "" : var_EN_MaxHoehe = "" : var_minSatelliten = "" : Logpfad = "" : KMLGPXpfad = "X"
                       var_VorzugsKarteIndex = 0 : var_StandartMap = "0" : var_HomePoint = True : var_Flugsymbole = "0"
                       var_PruefenDB = False : var_UpdateCheck = False : var_transparent = False
