@@ -59,7 +59,7 @@ Public Class BigMap
     ''' <summary>
     ''' Sets the map the settings choose and puts the markers they switch on at the start, the
     ''' landing, the fastest and the highest record of the loaded log, and the flight symbol at the
-    ''' position. Records count only where both coordinates are above zero, as for the map position.
+    ''' position. Records count only where both coordinates are above zero.
     ''' </summary>
     Private Sub KarteAufbauen()
         GMap1.MapType = Karten(If(var_StandartMap = "0", 0, Math.Max(0, Math.Min(var_VorzugsKarteIndex, Karten.Length - 1))))
