@@ -126,11 +126,9 @@ Module Module3
                 End If
             End While
 
-            ' Closing the StreamReader also closes the IniFileStream underneath it.
-            aStreamReader.Close()
-
         Catch ex As Exception
         Finally
+            ' Closing the StreamReader also closes the IniFileStream underneath it.
             If aStreamReader IsNot Nothing Then aStreamReader.Close()
         End Try
 
